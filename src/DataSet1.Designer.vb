@@ -3723,3 +3723,207 @@ Partial Public Class DataSet1
         End Property
     End Class
 End Class
+
+Namespace DataSet1TableAdapters
+    
+    '''<summary>
+    '''Base of the TableAdapters below: each reads and writes one table of Data.mdb, the SQLite database
+    '''in the working folder, through Mono.Data.Sqlite and the connection string of My.Settings.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public MustInherit Class SqliteTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly tableName As String
+        
+        Private ReadOnly keyColumn As String
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Protected Sub New(ByVal tableName As String, ByVal keyColumn As String)
+            MyBase.New
+            Me.tableName = tableName
+            Me.keyColumn = keyColumn
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Function OpenConnection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Dim connection As New Global.Mono.Data.Sqlite.SqliteConnection(Global.LanteLin.My.MySettings.Default.DataConnectionString)
+            connection.Open
+            Return connection
+        End Function
+        
+        Private Function NewCommand(ByVal connection As Global.Mono.Data.Sqlite.SqliteConnection, ByVal commandText As String, ByVal sourceColumns As Global.System.Collections.Generic.IEnumerable(Of String)) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(commandText, connection)
+            For Each sourceColumn As String In sourceColumns
+                Dim parameter As New Global.Mono.Data.Sqlite.SqliteParameter()
+                parameter.SourceColumn = sourceColumn
+                If (sourceColumn = Me.keyColumn) Then
+                    parameter.SourceVersion = Global.System.Data.DataRowVersion.Original
+                End If
+                command.Parameters.Add(parameter)
+            Next
+            Return command
+        End Function
+        
+        Protected Function FillTable(ByVal dataTable As Global.System.Data.DataTable) As Integer
+            If (Me._clearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Using connection As Global.Mono.Data.Sqlite.SqliteConnection = Me.OpenConnection, adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM [" & Me.tableName & "] ORDER BY [" & Me.keyColumn & "]", connection)
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+        
+        '''<summary>
+        '''Writes the added, changed and deleted rows: each row is found by its key, which the database numbers.
+        '''</summary>
+        Protected Function UpdateRows(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            If (dataRows.Length = 0) Then
+                Return 0
+            End If
+            Dim columns As New Global.System.Collections.Generic.List(Of String)()
+            For Each column As Global.System.Data.DataColumn In dataRows(0).Table.Columns
+                If (column.ColumnName <> Me.keyColumn) Then
+                    columns.Add(column.ColumnName)
+                End If
+            Next
+            Dim keyOnly() As String = New String() {Me.keyColumn}
+            Using connection As Global.Mono.Data.Sqlite.SqliteConnection = Me.OpenConnection, adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+                adapter.InsertCommand = Me.NewCommand(connection, "INSERT INTO [" & Me.tableName & "] ([" & String.Join("], [", columns) & "]) VALUES (" & String.Join(", ", columns.ConvertAll(Function(c) "?")) & ")", columns)
+                adapter.UpdateCommand = Me.NewCommand(connection, "UPDATE [" & Me.tableName & "] SET [" & String.Join("] = ?, [", columns) & "] = ? WHERE [" & Me.keyColumn & "] = ?", Global.System.Linq.Enumerable.Concat(columns, keyOnly))
+                adapter.DeleteCommand = Me.NewCommand(connection, "DELETE FROM [" & Me.tableName & "] WHERE [" & Me.keyColumn & "] = ?", keyOnly)
+                Return adapter.Update(dataRows)
+            End Using
+        End Function
+        
+        Public Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.UpdateRows(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        Protected Function Execute(ByVal commandText As String, ByVal ParamArray values() As Object) As Integer
+            Using connection As Global.Mono.Data.Sqlite.SqliteConnection = Me.OpenConnection, command As New Global.Mono.Data.Sqlite.SqliteCommand(commandText, connection)
+                For Each value As Object In values
+                    command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter() With {.Value = If(value, Global.System.DBNull.Value)})
+                Next
+                Return command.ExecuteNonQuery
+            End Using
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class DataTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("Data", "RecordID")
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.DataDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Function Insert(ByVal TestName As String, ByVal UserName As String, ByVal ProdModel As String, ByVal ProdSrNo As String, ByVal ProdLocation As String, ByVal BatchNo As String, ByVal DateTime As Date, ByVal JobRef As String, ByVal ProdTag As String, ByVal ReadingBrix As String, ByVal ReadingNd As String, ByVal SampleName As String, ByVal SelectedScale As String, ByVal Temp As String, ByVal UserScaleName As String, ByVal ReadingUserScale As String, ByVal Accept As String) As Integer
+            Return Me.Execute("INSERT INTO [Data] ([TestName], [UserName], [ProdModel], [ProdSrNo], [ProdLocation], [BatchNo], [DateTime], [JobRef], [ProdTag], [ReadingBrix], [ReadingNd], [SampleName], [SelectedScale], [Temp], [UserScaleName], [ReadingUserScale], [Accept]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", TestName, UserName, ProdModel, ProdSrNo, ProdLocation, BatchNo, DateTime, JobRef, ProdTag, ReadingBrix, ReadingNd, SampleName, SelectedScale, Temp, UserScaleName, ReadingUserScale, Accept)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class ProductSettingsTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("ProductSettings", "ProdID")
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.ProductSettingsDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataTable As DataSet1.ProductSettingsDataTable) As Integer
+            Return Me.UpdateRows(dataTable.Select("", "", Global.System.Data.DataViewRowState.CurrentRows Or Global.System.Data.DataViewRowState.Deleted))
+        End Function
+        
+        '''<summary>
+        '''Deletes the instrument by its ProdID; the other original values are passed as the callers have them.
+        '''</summary>
+        Public Overridable Function Delete(ByVal Original_ProdID As Integer, ByVal Original_ProdModel As Object, ByVal Original_ProdScale As Object, ByVal Original_ProdTag As Object, ByVal Original_ProdSrNo As Object, ByVal Original_ProdLocation As Object, ByVal Original_ProdDefaultUsrID As Object, ByVal Original_ProdComPort As Object, ByVal Original_ProdBaudrate As Object, ByVal Original_ProdParity As Object, ByVal Original_ProdDataBits As Object, ByVal Original_ProdStopBits As Object, ByVal Original_ProdCalDue As Object) As Integer
+            Return Me.Execute("DELETE FROM [ProductSettings] WHERE [ProdID] = ?", Original_ProdID)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class UserInfoTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("UserInfo", "UsrID")
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.UserInfoDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataTable As DataSet1.UserInfoDataTable) As Integer
+            Return Me.UpdateRows(dataTable.Select("", "", Global.System.Data.DataViewRowState.CurrentRows Or Global.System.Data.DataViewRowState.Deleted))
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class EventsTrailTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("EventsTrail", "EventId")
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.EventsTrailDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Function Insert(ByVal EventName As String, ByVal EventTime As Date, ByVal EventOwner As String, ByVal EventComment As String) As Integer
+            Return Me.Execute("INSERT INTO [EventsTrail] ([EventName], [EventTime], [EventOwner], [EventComment]) VALUES (?, ?, ?, ?)", EventName, EventTime, EventOwner, EventComment)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data. Settings has no key: its
+    '''rows are read in the order they were written, so the last row holds the settings in force.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class SettingsTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("Settings", "rowid")
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.SettingsDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+        
+        Public Overridable Function Insert(ByVal AutoBackTime As Short, ByVal BackupPath As String, ByVal LastBackup As Date) As Integer
+            Return Me.Execute("INSERT INTO [Settings] ([AutoBackTime], [BackupPath], [LastBackup]) VALUES (?, ?, ?)", AutoBackTime, BackupPath, LastBackup)
+        End Function
+    End Class
+End Namespace
