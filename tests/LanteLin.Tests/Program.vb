@@ -1,0 +1,107 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' LanteLin's Form1 for one test: it runs in a folder of its own that holds a fresh copy of the
+''' built Data.mdb, and a timer answers each modal window it opens (Dialog with OK, an InputBox
+''' with Answer), keeping what each Dialog said in Messages.
+''' </summary>
+Public Class Program
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "LanteLin-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As String = ""
+    Public DialogAnswer As DialogResult = DialogResult.OK
+    Public Form As LanteLin.Form1
+    Private ReadOnly Closer As New Timer With {.Interval = 30}
+    Private ReadOnly StartFolder As String = Environment.CurrentDirectory
+
+    Public Sub New(Optional ByVal prepare As Action(Of Program) = Nothing)
+        Directory.CreateDirectory(Folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data.mdb"), Path.Combine(Folder, "Data.mdb"))
+        Environment.CurrentDirectory = Folder
+        If prepare IsNot Nothing Then prepare(Me)
+        AddHandler Closer.Tick, AddressOf AnswerModalWindows
+        Closer.Start()
+    End Sub
+
+    ''' <summary>Opens Form1 as the program does: My.Application makes it its main form.</summary>
+    Public Function Start() As LanteLin.Form1
+        Dim app As New LanteLin.My.MyApplication()
+        GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
+        Form = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(app)
+        Form.Show()
+        Pump()
+        Return Form
+    End Function
+
+    Private Sub AnswerModalWindows(ByVal sender As Object, ByVal e As EventArgs)
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not open.Visible OrElse Not open.Modal Then Continue For
+            Dim message = TryCast(open, LanteLin.Dialog)
+            If message IsNot Nothing Then
+                Messages.Add(message.Label1.Text)
+                message.DialogResult = DialogAnswer
+            ElseIf open.AcceptButton IsNot Nothing Then
+                For Each box In AllControls(open).OfType(Of TextBox)()
+                    box.Text = Answer
+                Next
+                open.AcceptButton.PerformClick()
+            End If
+        Next
+    End Sub
+
+    Public Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Lets the form handle its waiting messages and timers for a while.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+
+    Public Sub Click(ByVal button As IButtonControl)
+        button.PerformClick()
+        Pump()
+    End Sub
+
+    Public Sub LogIn(ByVal name As String, ByVal password As String)
+        Form.UsernameEntry.Text = name
+        Form.PasswordEntry.Text = password
+        Click(Form.LoginBtn)
+    End Sub
+
+    ''' <summary>The first value of a query on the test's Data.mdb.</summary>
+    Public Function Query(ByVal sql As String, ParamArray values() As Object) As Object
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, "Data.mdb"))
+            connection.Open()
+            Using command As New SqliteCommand(sql, connection)
+                For Each value In values
+                    command.Parameters.Add(New SqliteParameter() With {.Value = value})
+                Next
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Function Events(ByVal name As String) As Long
+        Return Query("SELECT COUNT(*) FROM EventsTrail WHERE EventName = ?", name)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Form IsNot Nothing AndAlso Not Form.IsDisposed Then Form.Close()
+        Pump(50)
+        Closer.Dispose()
+        LanteLin.My.MyProject.Forms.Dialog = Nothing
+        LanteLin.My.MyProject.Forms.AboutBox1 = Nothing
+        Environment.CurrentDirectory = StartFolder
+        Directory.Delete(Folder, True)
+    End Sub
+End Class

@@ -1,0 +1,40 @@
+''' <summary>Start and leave (jobs 1 to 3).</summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartsThroughMyApplicationOnTheLoginPageAlone()
+        Using program As New Program()
+            Dim form = program.Start()
+            Assert.IsType(Of LanteLin.Form1)(form)
+            Assert.Equal({"LoginPage"}, form.Tab1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray())
+            Assert.False(form.StatusStrip1.Visible)
+            Assert.Equal(1L, program.Events("Application started"))
+            Assert.Empty(program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitFromTheMenuAuditsTheShutdownAndSavesTheLayout()
+        Using program As New Program()
+            program.Start()
+            SaveSetting("LanteLin", "Layout", "Width", "0")
+            program.Form.ExitToolStripMenuItem.PerformClick()
+            program.Pump()
+            Assert.True(program.Form.IsDisposed)
+            Assert.Equal(1L, program.Events("Application shutdown"))
+            Assert.Equal(program.Form.Width.ToString(), GetSetting("LanteLin", "Layout", "Width"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheMainIconOpensTheAboutBox()
+        Using program As New Program()
+            program.Start()
+            program.Form.MainIcon.PerformClick()
+            program.Pump()
+            Dim about = Application.OpenForms.OfType(Of LanteLin.AboutBox1)().Single()
+            Assert.True(about.Visible)
+            Assert.Equal("Version " & GetType(LanteLin.Form1).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
+        End Using
+    End Sub
+End Class
