@@ -176,7 +176,7 @@ Partial Public Class Form1
         OperatorName = ""
     End Sub
 
-    Private Sub PassRenewalTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub PassRenewalTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PassRenewalTimeTBox.Validating
         Try
             ' Val gives 0 for blank or non-numeric text, so such entries count as 0 and turn
             ' expiry off. Allowed values are 0, or 15 to 999 days. e.Cancel is never set, so focus
@@ -207,7 +207,7 @@ Partial Public Class Form1
             Dialog.ShowDialog()
         End Try
     End Sub
-    Private Sub MinPassLengthTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub MinPassLengthTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MinPassLengthTBox.Validating
         Try
             ' Allowed range is 4 to 25 characters. Non-numeric text counts as 0 and becomes 4.
             If Val(MinPassLengthTBox.Text) < 4 Then  'Minimum number of characters in a password
@@ -232,7 +232,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub AutoLogoutTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub AutoLogoutTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles AutoLogoutTimeTBox.Validating
         Try
             ' Allowed range is 1 to 120 minutes, the same minutes that set the idle timer
             ' interval. Non-numeric text or 0.5 both become 1.
@@ -256,7 +256,7 @@ Partial Public Class Form1
             Dialog.ShowDialog()
         End Try
     End Sub
-    Private Sub AutoBackupTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub AutoBackupTimeTBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles AutoBackupTimeTBox.Validating
         Try
             ' Allowed values are 0, which turns backup off, or 1 to 999 days.
             If Val(AutoBackupTimeTBox.Text) = 0 Then  'Days after which a backup of the database is to be made (0 disables)

@@ -91,6 +91,16 @@ Public Class Program
         End Using
     End Function
 
+    ''' <summary>Stores a user whose details are complete, as the administrator's user page leaves one.</summary>
+    Public Sub AddUser(ByVal name As String, ByVal password As String, ByVal isOperator As Boolean, ByVal isReviewer As Boolean, ByVal isAdmin As Boolean, Optional ByVal passwordAge As Integer = 0)
+        Query("INSERT INTO UserInfo (UsrName, UsrPassword, UsrOperator, UsrReviewer, UsrAdmin, UsrFailedlAtempts, UsrPasswordChange, UserFullName, UserLocation, UserHint, UserAnswer, UserChangePassword, UserPasswordExpiry, UserMinimumChar, UserLogoutTime) VALUES (?, ?, ?, ?, ?, 0, ?, ?, 'Lab', 'Pet?', 'Rex', 0, '90', '8', '5')",
+              name, password, isOperator, isReviewer, isAdmin, DateTime.Now.AddDays(-passwordAge), name & " Full")
+    End Sub
+
+    Public Function Pages() As String()
+        Return Form.Tab1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray()
+    End Function
+
     Public Function Events(ByVal name As String) As Long
         Return Query("SELECT COUNT(*) FROM EventsTrail WHERE EventName = ?", name)
     End Function

@@ -6,7 +6,7 @@ Public Class StartTests
         Using program As New Program()
             Dim form = program.Start()
             Assert.IsType(Of LanteLin.Form1)(form)
-            Assert.Equal({"LoginPage"}, form.Tab1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray())
+            Assert.Equal({"LoginPage"}, program.Pages())
             Assert.False(form.StatusStrip1.Visible)
             Assert.Equal(1L, program.Events("Application started"))
             Assert.Empty(program.Messages)
