@@ -317,7 +317,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Restarts the idle log-off timer and sends the start command to the instrument over SDev.
     ''' </summary>
-    Private Sub MeasureBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeasureBtn.Click
+    Private Sub MeasureBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeasureBtn.Click, StartBtn.Click
         ' Now reset the LogOff logic
         IdleTimer.Enabled = False
         ' Pressing Measure counts as activity and restarts the log-off countdown, the same way as
@@ -332,5 +332,34 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox("Error in communicating to " & InstrumentModel, MsgBoxStyle.Critical, "Error")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends the zero command to the instrument, which answers "ZERO SET END".
+    ''' </summary>
+    Private Sub ZeroBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeroBtn.Click
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = iLogOffTime * 60000
+        IdleTimer.Enabled = True
+        Try
+            If IsNumeric(SelectedInstrument) Then SDev.Write("*ZERO" & Chr(13) & Chr(10))
+        Catch ex As Exception
+            MsgBox("Error in communicating to " & InstrumentModel, MsgBoxStyle.Critical, "Error")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Steps the unit buttons nD, Brix and user scale in turn and keeps the chosen scale, which each
+    ''' stored reading carries.
+    ''' </summary>
+    Private Sub ScaleBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScaleBtn.Click
+        If UnitSelectNd.Checked = True Then
+            UnitSelectBrix.Checked = True
+        ElseIf UnitSelectBrix.Checked = True Then
+            UnitSelectUser.Checked = True
+        Else
+            UnitSelectNd.Checked = True
+        End If
+        SelectedScale = UnitDisplay.Text
     End Sub
 End Class

@@ -9,6 +9,8 @@ Partial Public Class Form1
 #Region "   Timer for receiving com port data "
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
+            ' Mono never raises SerialPort.DataReceived, so a line waiting at the port is handed on here.
+            If SDev.IsOpen AndAlso SDev.BytesToRead > 0 Then SDev_DataReceived(SDev, Nothing)
             If Tab1.Contains(MeasurementPage) _
             AndAlso Tab1.SelectedTab.Name = "MeasurementPage" _
             AndAlso RawDataReceived = True Then

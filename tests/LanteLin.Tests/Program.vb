@@ -97,6 +97,37 @@ Public Class Program
               name, password, isOperator, isReviewer, isAdmin, DateTime.Now.AddDays(-passwordAge), name & " Full")
     End Sub
 
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
+
+    Public Sub AddInstrument(ByVal tag As String, ByVal port As String, Optional ByVal calibrationDue As Date = #1/1/2100#)
+        Query("INSERT INTO ProductSettings (ProdModel, ProdTag, ProdSrNo, ProdLocation, ProdComPort, ProdBaudrate, ProdParity, ProdDataBits, ProdStopBits, ProdCalDue) VALUES ('RFM 300', ?, 'SN0001', ?, ?, '9600', 'None', '8', '1', ?)",
+              tag, "Lab " & tag, port, calibrationDue)
+    End Sub
+
+    ''' <summary>Starts the refractometer's stand-in on PORT, answering from the given readings.</summary>
+    Public Function StartRefractometer(ByVal port As String, ParamArray readings() As String) As Process
+        Dim file = Path.Combine(Folder, "readings.txt")
+        IO.File.WriteAllLines(file, readings)
+        Dim standIn = Process.Start(New ProcessStartInfo("bash", String.Join(" ", Path.Combine(Root, "stubs/refractometer.sh"), file, port)) With {.UseShellExecute = False})
+        Dim until = DateTime.Now.AddSeconds(60)
+        Do Until IO.File.Exists(port) OrElse DateTime.Now > until
+            Threading.Thread.Sleep(50)
+        Loop
+        StandIns.Add(standIn)
+        Return standIn
+    End Function
+
+    Private ReadOnly StandIns As New List(Of Process)
+
+    ''' <summary>Pumps until the condition holds, or five seconds have passed.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim until = DateTime.Now.AddSeconds(5)
+        Do Until condition() OrElse DateTime.Now > until
+            Pump(50)
+        Loop
+        Return condition()
+    End Function
+
     Public Function Pages() As String()
         Return Form.Tab1.TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray()
     End Function
@@ -109,6 +140,10 @@ Public Class Program
         If Form IsNot Nothing AndAlso Not Form.IsDisposed Then Form.Close()
         Pump(50)
         Closer.Dispose()
+        For Each standIn In StandIns
+            standIn.Kill()
+            standIn.WaitForExit()
+        Next
         LanteLin.My.MyProject.Forms.Dialog = Nothing
         LanteLin.My.MyProject.Forms.AboutBox1 = Nothing
         Environment.CurrentDirectory = StartFolder
