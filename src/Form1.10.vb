@@ -50,7 +50,7 @@ Partial Public Class Form1
         For Each drv In dt
 
             If drv.ProdLocation = SearchLocation.Text Then
-                Me.DataGridView4.Rows.Add(drv.RecordID, drv.SampleName, drv.BatchNo, drv.JobRef, drv.TestName, drv.ReadingNd, drv.ReadingBrix, drv.ReadingUserScale, drv.UserScaleName, drv.Temp, drv.UserName, drv.DateTime, drv.ProdTag, drv.ProdModel, drv.ProdSrNo, drv.ProdLocation)
+                Me.DataGridView4.Rows.Add(drv.RecordID, drv.SampleName, drv.BatchNo, drv.JobRef, drv.TestName, drv.ReadingNd, drv.ReadingBrix, drv.ReadingUserScale, drv.UserScaleName, drv.Temp, drv.UserName, drv.DateTime, drv.ProdTag, drv.ProdModel, drv.ProdSrNo, drv.ProdLocation, drv.Accept)
             End If
 
         Next drv

@@ -104,6 +104,11 @@ Public Class Program
               tag, "Lab " & tag, port, calibrationDue)
     End Sub
 
+    Public Sub AddReading(ByVal tag As String, ByVal user As String, ByVal sample As String, ByVal batch As String, ByVal time As Date)
+        Query("INSERT INTO Data (TestName, UserName, ProdModel, ProdSrNo, ProdLocation, BatchNo, DateTime, JobRef, ProdTag, ReadingBrix, ReadingNd, SampleName, SelectedScale, Temp, UserScaleName, ReadingUserScale, Accept) VALUES ('Test', ?, 'RFM 300', 'SN0001', ?, ?, ?, 'J-1', ?, '0.00', '1.33300', ?, 'nD', '20.0', 'Sugar', '12.5', 'Not Accepted')",
+              user, "Lab " & tag, batch, time, tag, sample)
+    End Sub
+
     ''' <summary>Starts the refractometer's stand-in on PORT, answering from the given readings.</summary>
     Public Function StartRefractometer(ByVal port As String, ParamArray readings() As String) As Process
         Dim file = Path.Combine(Folder, "readings.txt")
@@ -141,7 +146,7 @@ Public Class Program
         Pump(50)
         Closer.Dispose()
         For Each standIn In StandIns
-            standIn.Kill()
+            Process.Start("kill", standIn.Id.ToString()).WaitForExit()
             standIn.WaitForExit()
         Next
         LanteLin.My.MyProject.Forms.Dialog = Nothing

@@ -37,4 +37,16 @@ Public Class StartTests
             Assert.Equal("Version " & GetType(LanteLin.Form1).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AnInstrumentPastItsCalibrationDateIsWarnedAboutAtStart()
+        Using program As New Program(Sub(p)
+                                         p.AddInstrument("REFRA-1", "/dev/ttyUSB9", DateTime.Today.AddDays(-1))
+                                         p.AddInstrument("REFRA-2", "/dev/ttyUSB9", DateTime.Today.AddDays(30))
+                                     End Sub)
+            program.Start()
+            Assert.Equal({"Calibration of REFRA-1 Out of date .. ."}, program.Messages)
+            Assert.Equal(1L, program.Query("SELECT COUNT(*) FROM EventsTrail WHERE EventName = 'Calibration out of date' AND EventComment = 'REFRA-1'"))
+        End Using
+    End Sub
 End Class
