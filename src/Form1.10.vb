@@ -144,6 +144,11 @@ Partial Public Class Form1
             If (Me.PrintPreviewDialog1.ShowDialog() = DialogResult.OK) Then
                 ReviewIndex = 0
             End If
+            ' Mono's preview has no working print button and leaves the document on its preview controller, so the
+            ' report goes to the chosen printer through a standard controller once the preview closes.
+            ReviewIndex = 0
+            Me.PrintDocument2.PrintController = New System.Drawing.Printing.StandardPrintController()
+            Me.PrintDocument2.Print()
 
         End If
 
@@ -154,7 +159,8 @@ Partial Public Class Form1
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
 
-        Dim sf As New StringFormat
+        ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
+        Dim sf As New StringFormat(StringFormatFlags.NoClip)
         Dim fontHT As Font
         Dim LineHeight As Integer
         Dim ColCount As Integer

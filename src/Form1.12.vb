@@ -122,6 +122,11 @@ Partial Public Class Form1
             PrintDocument3.PrinterSettings = PrintDialog1.PrinterSettings
             PrintPreviewDialog1.Document = PrintDocument3
             PrintPreviewDialog1.ShowDialog()
+            ' Mono's preview has no working print button and leaves the document on its preview controller, so the
+            ' report goes to the chosen printer through a standard controller once the preview closes.
+            AuditIndex = 0
+            PrintDocument3.PrintController = New System.Drawing.Printing.StandardPrintController()
+            PrintDocument3.Print()
         End If
 
         ' This is logged whether or not the print dialog was accepted.
@@ -136,7 +141,8 @@ Partial Public Class Form1
     Private Sub PrintDocument3_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
 
 
-        Dim TextFormat As New System.Drawing.StringFormat
+        ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
+        Dim TextFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
         Dim nRectangle As Rectangle = e.PageBounds
         Dim PageHeight As Single = nRectangle.Height
         Dim PageWidth As Single = nRectangle.Width
@@ -335,7 +341,7 @@ Partial Public Class Form1
 
         ' Resetting to 0 on the last page lets a later rendering of the same document, such as
         ' printing from the preview, start from the first row again.
-        If AuditIndex < DataGridView5.Rows.Count - 1 Then
+        If AuditIndex < DataGridView5.Rows.Count Then
             PageIndex = PageIndex + 1
             e.HasMorePages = True
         Else

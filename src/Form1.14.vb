@@ -450,7 +450,7 @@ Partial Public Class Form1
         IdleTimer.Enabled = True
         DataGridView4.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         PageSetupDialog1.Document = PrintDocument4
-        PageSetupDialog1.PageSettings.Landscape = True
+        PageSetupDialog1.PageSettings.Landscape = False
         ReviewIndex = 0
         PageSetupDialog1.AllowOrientation = False
         PrintDialog1.UseEXDialog = True
@@ -462,6 +462,11 @@ Partial Public Class Form1
             If PrintPreviewDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ReviewIndex = 0
             End If
+            ' Mono's preview has no working print button and leaves the document on its preview controller, so the
+            ' report goes to the chosen printer through a standard controller once the preview closes.
+            PageIndexReview = 1
+            PrintDocument4.PrintController = New System.Drawing.Printing.StandardPrintController()
+            PrintDocument4.Print()
 
         End If
         EventsTrailTableAdapter1.Insert("Reviewer Single Page printed", Now, OperatorName, "")

@@ -20,7 +20,8 @@ Partial Public Class Form1
         Dim X As Single, Y As Single
         Dim Top As Single
 
-        Dim sf As New StringFormat
+        ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
+        Dim sf As New StringFormat(StringFormatFlags.NoClip)
         Dim PWidth As Single, PHeight As Single
         PWidth = e.PageBounds.Width
         PHeight = e.PageBounds.Height

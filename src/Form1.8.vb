@@ -220,6 +220,11 @@ Partial Public Class Form1
 
             PrintPreviewDialog1.Document = PrintDocument1
             PrintPreviewDialog1.ShowDialog()
+            ' Mono's preview has no working print button and leaves the document on its preview controller, so the
+            ' report goes to the chosen printer through a standard controller once the preview closes.
+            PageIndex = 1
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+            PrintDocument1.Print()
         End If
         ' This runs whether or not the print dialog was confirmed.
         EventsTrailTableAdapter1.Insert("Single sample report printed", Now(), OperatorName, "")

@@ -25,7 +25,8 @@ Partial Public Class Form1
         Dim TopMargin As Single
         Dim LeftMargin As Single
 
-        Dim fmt As New StringFormat
+        ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
+        Dim fmt As New StringFormat(StringFormatFlags.NoClip)
 
         Dim PrnImage As Image
 

@@ -13,10 +13,11 @@ Public Class Program
 
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "LanteLin-" & Guid.NewGuid().ToString("N"))
     Public ReadOnly Messages As New List(Of String)
-    Public Answer As String = ""
+    Public Answer As String
     Public DialogAnswer As DialogResult = DialogResult.OK
     Public Form As LanteLin.Form1
     Private ReadOnly Closer As New Timer With {.Interval = 30}
+    Private PreviewTicks As Integer
     Private ReadOnly StartFolder As String = Environment.CurrentDirectory
 
     Public Sub New(Optional ByVal prepare As Action(Of Program) = Nothing)
@@ -45,10 +46,18 @@ Public Class Program
             If message IsNot Nothing Then
                 Messages.Add(message.Label1.Text)
                 message.DialogResult = DialogAnswer
+            ElseIf TypeOf open Is PrintPreviewDialog Then
+                ' The preview is looked at for a while, then closed.
+                PreviewTicks += 1
+                If PreviewTicks < 15 Then Continue For
+                PreviewTicks = 0
+                open.Close()
             ElseIf open.AcceptButton IsNot Nothing Then
-                For Each box In AllControls(open).OfType(Of TextBox)()
-                    box.Text = Answer
-                Next
+                If Answer IsNot Nothing Then
+                    For Each box In AllControls(open).OfType(Of TextBox)()
+                        box.Text = Answer
+                    Next
+                End If
                 open.AcceptButton.PerformClick()
             End If
         Next
@@ -131,6 +140,34 @@ Public Class Program
             Pump(50)
         Loop
         Return condition()
+    End Function
+
+    ''' <summary>Runs the action, which prints, and returns the text of each page of the PDF that the printer writes.</summary>
+    Public Function PrintedPages(ByVal print As Action) As String()
+        Dim output = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(output)
+        Dim before = Directory.GetFiles(output)
+        print()
+        Dim pdf As String = Nothing
+        Dim until = DateTime.Now.AddSeconds(30)
+        Do While pdf Is Nothing AndAlso DateTime.Now < until
+            Pump(100)
+            pdf = Directory.GetFiles(output, "*.pdf").Except(before).FirstOrDefault()
+        Loop
+        Assert.NotNull(pdf)
+        Do While Run("lpstat", "-o") <> "" AndAlso DateTime.Now < until
+            Pump(100)
+        Loop
+        Dim pages = Run("pdftotext", "-layout " & pdf & " -").Split(ChrW(12))
+        Return pages.Take(pages.Length - 1).ToArray()
+    End Function
+
+    Private Shared Function Run(ByVal command As String, ByVal arguments As String) As String
+        Using tool = Process.Start(New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim output = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return output
+        End Using
     End Function
 
     Public Function Pages() As String()
