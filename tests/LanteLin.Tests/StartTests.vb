@@ -13,12 +13,14 @@ Public Class StartTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ExitFromTheMenuAuditsTheShutdownAndSavesTheLayout()
+    <Theory>
+    <InlineData("ExitToolStripMenuItem")>
+    <InlineData("MainCloseBtn")>
+    Public Sub ExitAuditsTheShutdownAndSavesTheLayout(ByVal item As String)
         Using program As New Program()
             program.Start()
             SaveSetting("LanteLin", "Layout", "Width", "0")
-            program.Form.ExitToolStripMenuItem.PerformClick()
+            DirectCast(GetType(LanteLin.Form1).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(program.Form), ToolStripItem).PerformClick()
             program.Pump()
             Assert.True(program.Form.IsDisposed)
             Assert.Equal(1L, program.Events("Application shutdown"))
@@ -35,6 +37,7 @@ Public Class StartTests
             Dim about = Application.OpenForms.OfType(Of LanteLin.AboutBox1)().Single()
             Assert.True(about.Visible)
             Assert.Equal("Version " & GetType(LanteLin.Form1).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
+            Assert.Equal("Copyright © LanteLin developers", about.LabelCopyright.Text)
         End Using
     End Sub
 
