@@ -383,6 +383,7 @@ Partial Class Form1
         Me.DataGridView4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView4.Location = New System.Drawing.Point(3, 313)
         Me.DataGridView4.Name = "DataGridView4"
+        Me.DataGridView4.RowTemplate.Height = 28
         Me.DataGridView4.ReadOnly = True
         Me.DataGridView4.Size = New System.Drawing.Size(1010, 304)
         Me.DataGridView4.TabIndex = 12
