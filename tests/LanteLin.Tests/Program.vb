@@ -144,7 +144,7 @@ Public Class Program
 
     ''' <summary>Runs the action, which prints, and returns the text of each page of the PDF that the printer writes.</summary>
     Public Function PrintedPages(ByVal print As Action) As String()
-        Dim output = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim output = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(output)
         Dim before = Directory.GetFiles(output)
         print()
