@@ -33,9 +33,9 @@ Public Class BackupTests
     Public Sub TheBackupPathAndDaysAreKeptInTheSettings()
         Using program = LogInAsAdministrator()
             program.Form.BackupPathTBox.Text = "/srv/backups"
-            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(program.Form.BackupPathTBox, {EventArgs.Empty})
+            program.Raise(program.Form.BackupPathTBox, "OnLostFocus", EventArgs.Empty)
             program.Form.AutoBackupTimeTBox.Text = "3"
-            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(program.Form.AutoBackupTimeTBox, {EventArgs.Empty})
+            program.Raise(program.Form.AutoBackupTimeTBox, "OnLostFocus", EventArgs.Empty)
             Assert.Equal("3|/srv/backups", program.Query("SELECT AutoBackTime || '|' || BackupPath FROM Settings ORDER BY rowid DESC LIMIT 1"))
         End Using
     End Sub

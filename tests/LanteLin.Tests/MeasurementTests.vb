@@ -106,10 +106,9 @@ Public Class MeasurementTests
 
     <Fact>
     Public Sub DoubleClickingAHeaderHidesItsColumnAndAnotherButtonShowsAllAgain()
-        Dim header = GetType(DataGridView).GetMethod("OnColumnHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        header.Invoke(form.DataGridView1, {New DataGridViewCellMouseEventArgs(2, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+        program.Raise(form.DataGridView1, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(2, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
         Assert.False(form.DataGridView1.Columns(2).Visible)
-        header.Invoke(form.DataGridView1, {New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0))})
+        program.Raise(form.DataGridView1, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0)))
         Assert.True(form.DataGridView1.Columns.Cast(Of DataGridViewColumn).All(Function(c) c.Visible))
     End Sub
 End Class

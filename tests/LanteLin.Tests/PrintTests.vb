@@ -98,10 +98,9 @@ Public Class PrintTests
     <InlineData("ReviewPage", "DataGridView4", "ReviewSinglePage", "PrintDocument4", 700)>
     <InlineData("AuditTrailPage", "DataGridView5", "AuditPrintBtn", "PrintDocument3", 900)>
     Public Sub APageSetTooSmallIsReported(ByVal page As String, ByVal grid As String, ByVal button As String, ByVal document As String, ByVal topMargin As Integer)
-        Dim member = Function(name As String) GetType(LanteLin.Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
-        SelectRows(member(page), member(grid), 0)
-        DirectCast(member(document), PrintDocument).DefaultPageSettings.Margins = New Margins(350, 350, topMargin, 50)
-        program.Click(member(button))
+        SelectRows(program.Member(page), program.Member(grid), 0)
+        DirectCast(program.Member(document), PrintDocument).DefaultPageSettings.Margins = New Margins(350, 350, topMargin, 50)
+        program.Click(program.Member(button))
         Assert.Contains("Print page set is small or landscape. Please change .. .", program.Messages)
     End Sub
 End Class

@@ -32,8 +32,8 @@ Public Class Program
     ''' <summary>Opens Form1 as the program does: My.Application makes it its main form.</summary>
     Public Function Start() As LanteLin.Form1
         Dim app As New LanteLin.My.MyApplication()
-        GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
-        Form = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(app)
+        GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
+        Form = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", Hidden).GetValue(app)
         Form.Show()
         Pump()
         Return Form
@@ -74,6 +74,18 @@ Public Class Program
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop While DateTime.Now < until
+    End Sub
+
+    Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ''' <summary>A control or component of Form1, by its name.</summary>
+    Public Function Member(ByVal name As String) As Object
+        Return GetType(LanteLin.Form1).GetProperty(name, Hidden).GetValue(Form)
+    End Function
+
+    ''' <summary>Raises an event of a control as Windows Forms does, through its protected On... method.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal onMethod As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onMethod, Hidden).Invoke(target, {args})
     End Sub
 
     Public Sub Click(ByVal button As IButtonControl)

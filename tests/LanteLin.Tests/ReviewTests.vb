@@ -69,10 +69,9 @@ Public Class ReviewTests
 
     <Fact>
     Public Sub DoubleClickingAHeaderHidesItsColumnAndAnotherButtonShowsAllAgain()
-        Dim header = GetType(DataGridView).GetMethod("OnColumnHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        header.Invoke(form.DataGridView4, {New DataGridViewCellMouseEventArgs(3, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+        program.Raise(form.DataGridView4, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(3, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
         Assert.False(form.DataGridView4.Columns(3).Visible)
-        header.Invoke(form.DataGridView4, {New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0))})
+        program.Raise(form.DataGridView4, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0)))
         Assert.True(form.DataGridView4.Columns.Cast(Of DataGridViewColumn).All(Function(c) c.Visible))
     End Sub
 End Class

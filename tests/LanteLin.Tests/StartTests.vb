@@ -20,7 +20,7 @@ Public Class StartTests
         Using program As New Program()
             program.Start()
             SaveSetting("LanteLin", "Layout", "Width", "0")
-            DirectCast(GetType(LanteLin.Form1).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(program.Form), ToolStripItem).PerformClick()
+            DirectCast(program.Member(item), ToolStripItem).PerformClick()
             program.Pump()
             Assert.True(program.Form.IsDisposed)
             Assert.Equal(1L, program.Events("Application shutdown"))

@@ -182,9 +182,9 @@ Public Class UserTests
     Public Sub TheBoxesOfTheUserAndAdminPagesKeepTheirRanges(ByVal box As String, ByVal typed As String, ByVal kept As String)
         Using program As New Program()
             program.Start()
-            Dim field = DirectCast(GetType(LanteLin.Form1).GetProperty(box, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public).GetValue(program.Form), TextBox)
+            Dim field = DirectCast(program.Member(box), TextBox)
             field.Text = typed
-            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(field, {New CancelEventArgs()})
+            program.Raise(field, "OnValidating", New CancelEventArgs())
             program.Pump()
             Assert.Equal(kept, field.Text)
             Assert.NotEmpty(program.Messages)
