@@ -69,7 +69,7 @@ Partial Public Class Form1
         IdleTimer.Enabled = True
 
         ' When the start is after the end, the grid is left as it was.
-        If (StartDateTimePick.Value > EndDateTimePick.Value) Then
+        If (StartDateTimePick.Value.Date > EndDateTimePick.Value.Date) Then
             Exit Sub
         End If
 
@@ -79,7 +79,7 @@ Partial Public Class Form1
         For Each drv In dt
 
             ' Both ends of the range are inclusive.
-            If (drv.DateTime >= StartDateTimePick.Value And drv.DateTime <= EndDateTimePick.Value) Then
+            If (drv.DateTime.Date >= StartDateTimePick.Value.Date And drv.DateTime.Date <= EndDateTimePick.Value.Date) Then
                 Me.DataGridView4.Rows.Add(drv.RecordID, drv.SampleName, drv.BatchNo, drv.JobRef, drv.TestName, drv.ReadingNd, drv.ReadingBrix, drv.ReadingUserScale, drv.UserScaleName, drv.Temp, drv.UserName, drv.DateTime, drv.ProdTag, drv.ProdModel, drv.ProdSrNo, drv.ProdLocation, drv.Accept)
             End If
 
@@ -98,7 +98,7 @@ Partial Public Class Form1
         IdleTimer.Interval = (iLogOffTime * 60000)
         IdleTimer.Enabled = True
 
-        If (StartDateTimePick.Value > EndDateTimePick.Value) Then
+        If (StartDateTimePick.Value.Date > EndDateTimePick.Value.Date) Then
             Exit Sub
         End If
 
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
         For Each drv In dt
 
-            If (drv.DateTime >= StartDateTimePick.Value And drv.DateTime <= EndDateTimePick.Value) Then
+            If (drv.DateTime.Date >= StartDateTimePick.Value.Date And drv.DateTime.Date <= EndDateTimePick.Value.Date) Then
                 Me.DataGridView4.Rows.Add(drv.RecordID, drv.SampleName, drv.BatchNo, drv.JobRef, drv.TestName, drv.ReadingNd, drv.ReadingBrix, drv.ReadingUserScale, drv.UserScaleName, drv.Temp, drv.UserName, drv.DateTime, drv.ProdTag, drv.ProdModel, drv.ProdSrNo, drv.ProdLocation, drv.Accept)
             End If
 
@@ -469,4 +469,18 @@ Partial Public Class Form1
 
     End Sub
     
+    ''' <summary>
+    ''' Mono's DataGridView never raises ColumnHeaderMouseDoubleClick, so a double click that HitTest finds on a column
+    ''' header is handed on here to the header handler of its grid.
+    ''' </summary>
+    Private Sub DataGridView_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDoubleClick, DataGridView4.MouseDoubleClick
+        Dim Hit As DataGridView.HitTestInfo = DirectCast(sender, DataGridView).HitTest(e.X, e.Y)
+        If Hit.Type <> DataGridViewHitTestType.ColumnHeader Then Exit Sub
+        Dim HeaderArgs As New DataGridViewCellMouseEventArgs(Hit.ColumnIndex, -1, e.X, e.Y, e)
+        If sender Is DataGridView1 Then
+            DataGridView1_ColumnHeaderMouseDoubleClick(sender, HeaderArgs)
+        Else
+            DataGridView4_ColumnHeaderMouseDoubleClick(sender, HeaderArgs)
+        End If
+    End Sub
 End Class

@@ -103,7 +103,7 @@ Partial Public Class Form1
             ProductSettingsRow(ProductSettingsTable.ProdParityColumn.Ordinal) = Me.SetParityCBox.Text
             ProductSettingsRow(ProductSettingsTable.ProdDataBitsColumn.Ordinal) = Me.SetDatabitsCBox.Text
             ProductSettingsRow(ProductSettingsTable.ProdStopBitsColumn.Ordinal) = Me.SetStopbitsCBox.Text
-            ProductSettingsRow(ProductSettingsTable.ProdCalDueColumn.Ordinal) = Me.DateTimePicker1.Value
+            ProductSettingsRow(ProductSettingsTable.ProdCalDueColumn.Ordinal) = Me.DateTimePicker1.Value.Date
             ProductSettingsTable.Rows.Add(ProductSettingsRow)
             ProductSettingsTableAdapter1.Update(ProductSettingsTable)
             Me.TagCBox.Items.Add(Me.TagCBox.Text)
@@ -443,9 +443,9 @@ AfterUpdate:
             IdleTimer.Interval = iLogOffTime * 60000
             IdleTimer.Enabled = True
             If Trim(BackupPathTBox.Text) = "" Then
-                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now(), " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now(), " yyMMdd HHmmtt") & ".bak")
             Else
-                My.Computer.FileSystem.CopyFile("Data.mdb", BackupPathTBox.Text & "\Data" & Format(Now(), " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", BackupPathTBox.Text & "\Data" & Format(Now(), " yyMMdd HHmmtt") & ".bak")
             End If
 
             Dialog.Label1.BackColor = Color.Transparent

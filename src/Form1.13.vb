@@ -71,7 +71,7 @@ Partial Public Class Form1
                 TestNameEntry.Text = FixNull(MyMeasDT.Item(MyMeasDT.Rows.Count - 1).Item(MyMeasDT.TestNameColumn.Ordinal))
                 TestName = TestNameEntry.Text
                 SampleNameEntry.Text = FixNull(MyMeasDT.Item(MyMeasDT.Rows.Count - 1).Item(MyMeasDT.SampleNameColumn.Ordinal))
-                TestName = SampleNameEntry.Text
+                SampleName = SampleNameEntry.Text
                 BatchNoEntry.Text = FixNull(MyMeasDT.Item(MyMeasDT.Rows.Count - 1).Item(MyMeasDT.BatchNoColumn.Ordinal))
                 BatchNo = BatchNoEntry.Text
                 JobRefEntry.Text = FixNull(MyMeasDT.Item(MyMeasDT.Rows.Count - 1).Item(MyMeasDT.JobRefColumn.Ordinal))
@@ -138,6 +138,8 @@ Partial Public Class Form1
             ' Written before OperatorName is cleared below, so the row still names the operator
             ' who was logged out.
             EventsTrailTableAdapter1.Insert(OperatorName & " " & "Auto Logout", Now, OperatorName, "")
+            ' Mono's TabControl fails while painting when the page that holds the focus is removed, so the focus leaves first.
+            Tab1.Focus()
             If Tab1.Controls.Contains(MeasurementPage) = True Then
                 ' Each page goes out with its own button, so the button panel only offers pages
                 ' still present.
@@ -193,7 +195,7 @@ Partial Public Class Form1
                 Dialog.Label1.Text = "Password renewal time can not be less than 15 days .. ."
                 Dialog.OKBtn.Enabled = True
                 Dialog.ShowDialog()
-            ElseIf Val(PassRenewalTimeTBox.Text) >= 999 Then
+            ElseIf Val(PassRenewalTimeTBox.Text) > 999 Then
                 PassRenewalTimeTBox.Text = "999"
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.Label1.Text = "Password renewal time can not be more than 999 days .. ."
@@ -216,7 +218,7 @@ Partial Public Class Form1
                 Dialog.Label1.Text = "Minimum password length can not be less than 4 characters .. ."
                 Dialog.OKBtn.Enabled = True
                 Dialog.ShowDialog()
-            ElseIf Val(MinPassLengthTBox.Text) >= 25 Then
+            ElseIf Val(MinPassLengthTBox.Text) > 25 Then
                 MinPassLengthTBox.Text = "25"
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.Label1.Text = "Minimum password length can not be more than 25 characters .. ."

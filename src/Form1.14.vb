@@ -38,7 +38,7 @@ Partial Public Class Form1
                         OperatorFullName = my_table.Item(index).Item(my_table.UserFullNameColumn.Ordinal)
                         OperatorLocation = my_table.Item(index).Item(my_table.UserLocationColumn.Ordinal)
                         If Not IsDBNull(my_table.Item(index).Item(my_table.UsrPasswordChangeColumn.Ordinal)) Then
-                            If DateDiff(DateInterval.Day, CDate(my_table.Item(index).Item(my_table.UsrPasswordChangeColumn.Ordinal)), Now) > Val(FixNull(my_table.Item(index).Item(my_table.UserPasswordExpiryColumn.Ordinal))) Then
+                            If Val(FixNull(my_table.Item(index).Item(my_table.UserPasswordExpiryColumn.Ordinal))) > 0 AndAlso DateDiff(DateInterval.Day, CDate(my_table.Item(index).Item(my_table.UsrPasswordChangeColumn.Ordinal)), Now) > Val(FixNull(my_table.Item(index).Item(my_table.UserPasswordExpiryColumn.Ordinal))) Then
                                 EventsTrailTableAdapter1.Insert("Expired password error", Now, UsernameEntry.Text, "")
                                 Dialog.Panel2.BackColor = System.Drawing.Color.Transparent
                                 Dialog.OKBtn.Enabled = True
@@ -62,6 +62,8 @@ Partial Public Class Form1
                         StatusUsername.Text = "User : " + OperatorName
                         BlockUser()
                         EventsTrailTableAdapter1.Insert("Change my settings", Now, UsernameEntry.Text, "")
+                        ' Mono's TabControl fails while painting when the page that holds the focus is removed, so the focus leaves first.
+                        Tab1.Focus()
                         If Tab1.Controls.Contains(LoginPage) Then Tab1.Controls.Remove(LoginPage)
                         If Tab1.Controls.Contains(MeasurementPage) Then Tab1.Controls.Remove(MeasurementPage)
                         If Tab1.Controls.Contains(UserPage) Then Tab1.Controls.Remove(UserPage)
@@ -74,6 +76,9 @@ Partial Public Class Form1
                         FullNameEntry.Text = FixNull(my_table.Item(index).Item(my_table.UserFullNameColumn.Ordinal))
                         LocationEntry.Text = FixNull(my_table.Item(index).Item(my_table.UserLocationColumn.Ordinal))
                         PasswordResetHintTBox.Text = FixNull(my_table.Item(index).Item(my_table.UserHintColumn.Ordinal))
+                        PassRenewalTimeTBox.Text = FixNull(my_table.Item(index).Item(my_table.UserPasswordExpiryColumn.Ordinal))
+                        MinPassLengthTBox.Text = FixNull(my_table.Item(index).Item(my_table.UserMinimumCharColumn.Ordinal))
+                        AutoLogoutTimeTBox.Text = FixNull(my_table.Item(index).Item(my_table.UserLogoutTimeColumn.Ordinal))
                         UserInfoTableAdapter1.Update(my_table)
                         DataGridView1.Rows.Clear()
                         DataGridView4.Rows.Clear()
@@ -245,9 +250,9 @@ Partial Public Class Form1
             IdleTimer.Enabled = True
 
             If Trim(strBackupPath) = "" Then
-                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" + Format(Now, " yyMMdd hhmmtt") + ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" + Format(Now, " yyMMdd HHmmtt") + ".bak")
             Else
-                My.Computer.FileSystem.CopyFile("Data.mdb", strBackupPath + "\" + "Data" + Format(Now, " yyMMdd hhmmtt") + ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", strBackupPath + "\" + "Data" + Format(Now, " yyMMdd HHmmtt") + ".bak")
             End If
             dtBackupDate = Now
             SettingsTableAdapter1.Insert(iAutoBackupTime, strBackupPath, dtBackupDate)

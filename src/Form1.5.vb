@@ -36,7 +36,7 @@ Partial Public Class Form1
                         iLogOffTime = Val(UserInfo.Item(Temp).Item(UserInfo.UserLogoutTimeColumn.Ordinal))
                         If Not IsDBNull(UserInfo.Item(Temp).Item(UserInfo.UsrPasswordChangeColumn.Ordinal)) Then
                             If UserInfo.Item(Temp).Item(UserInfo.UserChangePasswordColumn.Ordinal) = False Then
-                                If (DateDiff(DateInterval.Hour, UserInfo.Item(Temp).Item(UserInfo.UsrPasswordChangeColumn.Ordinal), (Now))) > (Val(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) * 24) Then
+                                If Val(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) > 0 AndAlso (DateDiff(DateInterval.Hour, UserInfo.Item(Temp).Item(UserInfo.UsrPasswordChangeColumn.Ordinal), (Now))) > (Val(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) * 24) Then
                                     EventsTrailTableAdapter1.Insert("Expired password error", Now(), UsernameEntry.Text, "")
                                     dialog.Label1.BackColor = Color.Transparent
                                     dialog.OKBtn.Enabled = False
@@ -109,6 +109,8 @@ Partial Public Class Form1
 
                         End If
 
+                        ' Mono's TabControl fails while painting when the page that holds the focus is removed, so the focus leaves first.
+                        Tab1.Focus()
                         If Tab1.Controls.Contains(LoginPage) Then
                             Tab1.Controls.Remove(LoginPage)
                             FlowLayoutPanel1.Controls.Remove(LoginBtn1)
@@ -376,6 +378,8 @@ Partial Public Class Form1
     End Sub
     Private Sub LoginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginToolStripMenuItem.Click
 
+        ' Mono's TabControl fails while painting when the page that holds the focus is removed, so the focus leaves first.
+        Tab1.Focus()
         If Tab1.Controls.Contains(MeasurementPage) Then
             Tab1.Controls.Remove(MeasurementPage)
             FlowLayoutPanel1.Controls.Remove(MeasurementBtn)

@@ -22,8 +22,8 @@ Partial Public Class Form1
                 Dim iEndIndex As Short
                 Dim bErrFound As Boolean = False
 
-                ' Status messages still flow through the rest of the routine, so they are saved as
-                ' a data row with the message text as both nD and Brix and an empty temperature.
+                ' Status messages are shown and audited, and leave before the database insert below,
+                ' so they are never stored as readings.
                 If InStr(RawDataRead, "ZERO SET END", CompareMethod.Text) Then
                     EventsTrailTableAdapter1.Insert("ZERO SET END", Now, OperatorName, "Zero set done")
                     ReadingDisplay.Text = "ZERO SET END"
@@ -115,6 +115,8 @@ Partial Public Class Form1
                     ReadingDisplay.Text = "OUT OF RANGE"
                     Exit Sub
                 End If
+
+                If bErrFound = True Then Exit Sub
 
                 ' Written before the grid row and audit entry, so a failed insert adds neither.
                 ' Every new reading starts as "Not Accepted".
@@ -380,8 +382,8 @@ Partial Public Class Form1
             Me.WindowState = FormWindowState.Maximized
 
             ' With a 7-day setting and a last backup 7 days ago, DateDiff gives 7 and the backup
-            ' runs. A setting of 0 backs up at every start.
-            If DateDiff(DateInterval.Day, dtBackupDate, Now) >= iAutoBackupTime Then
+            ' runs. A setting of 0 turns auto backup off.
+            If iAutoBackupTime > 0 AndAlso DateDiff(DateInterval.Day, dtBackupDate, Now) >= iAutoBackupTime Then
                 AutoBackup()
             End If
 

@@ -75,7 +75,7 @@ Partial Public Class Form1
                         Dialog.Label1.Text = "Minimum password length can not be less than 8 characters .. ."
                         Dialog.ShowDialog()
                         Exit Sub
-                    ElseIf (Val(MinPassLengthTBox.Text) >= 25) Then
+                    ElseIf (Val(MinPassLengthTBox.Text) > 25) Then
                         MinPassLengthTBox.Text = "25"
                         Dialog.Label1.BackColor = Color.Transparent
                         Dialog.OKBtn.Enabled = False

@@ -22,9 +22,11 @@ Public Class BackupTests
         Using program = LogInAsAdministrator()
             Dim folder = Directory.CreateDirectory(Path.Combine(program.Folder, "backups")).FullName
             program.Form.BackupPathTBox.Text = folder
+            Dim before = DateTime.Now
             program.Click(program.Form.BackupBtn)
             Assert.Contains("Backup created successfully !!", program.Messages)
-            Assert.Single(Backups(folder))
+            ' Named on the 24-hour clock, so that names sort by time.
+            Assert.Contains(Backups(folder).Single(), {before, DateTime.Now}.Select(Function(t) "Data" & Format(t, " yyMMdd HHmmtt") & ".bak"))
             Assert.Equal(1L, program.Events("Backup created"))
         End Using
     End Sub
@@ -44,9 +46,9 @@ Public Class BackupTests
     Public Sub RestorePutsTheNewestBackupBackAndKeepsTheOldFile()
         Using program = LogInAsAdministrator()
             Dim folder = Directory.CreateDirectory(Path.Combine(program.Folder, "backups")).FullName
-            File.Copy(Path.Combine(program.Folder, "Data.mdb"), Path.Combine(folder, "Data 200101 0900AM.bak"))
+            File.Copy(Path.Combine(program.Folder, "Data.mdb"), Path.Combine(folder, "Data 200101 1218PM.bak"))
             program.Query("UPDATE UserInfo SET UserFullName = 'Old' WHERE UsrName = 'boss'")
-            File.Copy(Path.Combine(program.Folder, "Data.mdb"), Path.Combine(folder, "Data 200102 0900AM.bak"))
+            File.Copy(Path.Combine(program.Folder, "Data.mdb"), Path.Combine(folder, "Data 200101 1305PM.bak"))
             program.Query("UPDATE UserInfo SET UserFullName = 'Changed' WHERE UsrName = 'boss'")
 
             program.Form.RestorePathBtn.Text = folder
@@ -69,7 +71,7 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub AutoBackupRunsAtStartWhenItsDaysHavePassed()
+    Public Sub AutoBackupRunsAtStartWhenItsDaysHavePassedUnlessItIsOff()
         Using program As New Program(Sub(p) p.Query("UPDATE Settings SET LastBackup = ?", DateTime.Now.AddDays(-7)))
             program.Start()
             Assert.Single(Backups(program.Folder))
@@ -77,6 +79,10 @@ Public Class BackupTests
             Assert.Equal(DateTime.Today, CDate(program.Query("SELECT LastBackup FROM Settings ORDER BY rowid DESC LIMIT 1")).Date)
         End Using
         Using program As New Program(Sub(p) p.Query("UPDATE Settings SET LastBackup = ?", DateTime.Now.AddDays(-6)))
+            program.Start()
+            Assert.Empty(Backups(program.Folder))
+        End Using
+        Using program As New Program(Sub(p) p.Query("UPDATE Settings SET AutoBackTime = 0, LastBackup = ?", DateTime.Now.AddDays(-7)))
             program.Start()
             Assert.Empty(Backups(program.Folder))
         End Using

@@ -3,8 +3,9 @@ Public Class InstrumentTests
     Implements IDisposable
 
     Private ReadOnly program As New Program(Sub(p)
-                                                 p.AddUser("boss", "pass@word1", False, False, True)
+                                                 p.AddUser("boss", "pass@word1", True, False, True)
                                                  p.AddInstrument("REFRA-1", "/dev/ttyUSB9")
+                                                 p.AddReading("REFRA-1", "boss", "Syrup", "B-1", DateTime.Now)
                                              End Sub)
     Private ReadOnly form As LanteLin.Form1
 
@@ -27,7 +28,7 @@ Public Class InstrumentTests
         form.LocationTBox.Text = "Plant 2"
         form.SelectComPortCBox.SelectedItem = "/dev/ttyUSB9"
         form.SetBaudrateCBox.Text = "9600"
-        form.DateTimePicker1.Value = #6/30/2030#
+        form.DateTimePicker1.Value = #6/30/2030 2:00:00 PM#
     End Sub
 
     Private Function Instruments(ByVal where As String) As Long
@@ -46,13 +47,13 @@ Public Class InstrumentTests
 
         Fill("REFRA-2")
         program.Click(form.AddInstruBtn)
-        Assert.Equal(1L, Instruments("ProdTag = 'REFRA-2' AND ProdModel = 'RFM 340' AND ProdParity = 'None' AND ProdDataBits = '8' AND ProdStopBits = '1' AND ProdComPort = '/dev/ttyUSB9'"))
+        Assert.Equal(1L, Instruments("ProdTag = 'REFRA-2' AND ProdModel = 'RFM 340' AND ProdParity = 'None' AND ProdDataBits = '8' AND ProdStopBits = '1' AND ProdComPort = '/dev/ttyUSB9' AND ProdCalDue LIKE '2030-06-30%' AND time(ProdCalDue) = '00:00:00'"))
         Assert.Equal(1L, program.Events("New instrument addition"))
         Assert.Contains("REFRA-2", form.SelectInstrument.Items.Cast(Of Object).Select(Function(i) i.ToString()))
     End Sub
 
     <Fact>
-    Public Sub SaveCreatesANewInstrumentAndUpdatesAKnownOne()
+    Public Sub SaveCreatesANewInstrumentAndUpdatesAKnownOneThenMeasurementGoesOn()
         Fill("REFRA-2")
         program.Click(form.InstrumentSaveBtn)
         Assert.Equal(1L, program.Events("A new instrument added"))
@@ -67,6 +68,14 @@ Public Class InstrumentTests
         Assert.Equal(1L, program.Events("Instrument details updated"))
         Assert.Equal(1L, Instruments("ProdTag = 'REFRA-1' AND ProdLocation = 'Plant 9'"))
         Assert.Equal(2L, Instruments("1"))
+
+        ' A reading taken after the save keeps the test name that the reload put back.
+        form.Tab1.SelectTab(form.MeasurementPage)
+        form.SelectInstrument.SelectedItem = "REFRA-1"
+        program.Pump()
+        program.Click(form.MeasureBtn)
+        Assert.True(program.WaitFor(Function() program.Query("SELECT COUNT(*) FROM Data") = 2))
+        Assert.Equal("Test|Syrup", program.Query("SELECT TestName || '|' || SampleName FROM Data ORDER BY RecordID DESC LIMIT 1"))
     End Sub
 
     <Fact>

@@ -12,7 +12,7 @@ Public Class MeasurementTests
     Public Sub New()
         program.StartRefractometer(Port, "181226,1005,nD=1.33300,Brix=0.00,Sugar=12.5,T=20.0,",
                                    "181226,1006,nD=over,Brix=over,Sugar=over,T=20.1,",
-                                   "181226,1007,nD=1.34000,Brix=4.50,Sugar=14.0,T=20.2,")
+                                   "OUT OF WATER")
         form = program.Start()
         program.LogIn("oper", "pass@word1")
         form.SelectInstrument.SelectedItem = "REFRA-1"
@@ -63,20 +63,26 @@ Public Class MeasurementTests
     End Sub
 
     <Fact>
-    Public Sub AnOverRangeNdIsAuditedAndNotStored()
+    Public Sub AnOverRangeNdAndOutOfWaterAreAuditedAndNotStored()
         program.Click(form.StartBtn)
         Assert.True(program.WaitFor(Function() Readings() = 1))
         program.Click(form.StartBtn)
         Assert.True(program.WaitFor(Function() form.ReadingDisplay.Text = "OUT OF RANGE"))
         Assert.Equal(1L, program.Events("OUT OF RANGE"))
+        program.Click(form.StartBtn)
+        Assert.True(program.WaitFor(Function() program.Events("OUT OF WATER") = 1))
+        Assert.Equal("OUT OF WATER", form.ReadingDisplay.Text)
         Assert.Equal(1L, Readings())
+        Assert.Equal(1, form.DataGridView1.Rows.Count)
     End Sub
 
     <Fact>
-    Public Sub ZeroBringsZeroSetEnd()
+    Public Sub ZeroBringsZeroSetEndAndStoresNothing()
         program.Click(form.ZeroBtn)
         Assert.True(program.WaitFor(Function() program.Events("ZERO SET END") = 1))
         Assert.Equal("ZERO SET END", form.ReadingDisplay.Text)
+        Assert.Equal(0L, Readings())
+        Assert.Equal(0, form.DataGridView1.Rows.Count)
     End Sub
 
     <Fact>
@@ -106,9 +112,9 @@ Public Class MeasurementTests
 
     <Fact>
     Public Sub DoubleClickingAHeaderHidesItsColumnAndAnotherButtonShowsAllAgain()
-        program.Raise(form.DataGridView1, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(2, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+        program.DoubleClickHeader(form.DataGridView1, 2, MouseButtons.Left)
         Assert.False(form.DataGridView1.Columns(2).Visible)
-        program.Raise(form.DataGridView1, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0)))
+        program.DoubleClickHeader(form.DataGridView1, 0, MouseButtons.Right)
         Assert.True(form.DataGridView1.Columns.Cast(Of DataGridViewColumn).All(Function(c) c.Visible))
     End Sub
 End Class

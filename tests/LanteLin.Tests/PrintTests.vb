@@ -70,6 +70,7 @@ Public Class PrintTests
         SelectRows(form.ReviewPage, form.DataGridView4, 1, 2)
         Dim pages = Print(form.ReviewSinglePage)
         Assert.Equal({"Sample2", "Sample3"}, pages.Select(Function(p) Regex.Match(p, "Sample\d").Value).OrderBy(Function(s) s))
+        Assert.All(pages, Sub(p) Assert.Matches("Sugar\s+: 12\.5", p))
         Assert.Equal(1L, program.Events("Reviewer Single Page printed"))
     End Sub
 

@@ -93,9 +93,22 @@ Public Class Program
         Pump()
     End Sub
 
+    ''' <summary>Puts the focus in a control of the active window, where a user's typing or click leaves it.</summary>
+    Public Sub PutFocusIn(ByVal target As Control)
+        Form.Activate()
+        target.Focus()
+    End Sub
+
+    ''' <summary>Double clicks the header of a grid's column with the button, at the point where the grid shows it.</summary>
+    Public Sub DoubleClickHeader(ByVal grid As DataGridView, ByVal column As Integer, ByVal button As MouseButtons)
+        Dim header = grid.GetCellDisplayRectangle(column, -1, False)
+        Raise(grid, "OnMouseDoubleClick", New MouseEventArgs(button, 2, header.X + header.Width \ 2, header.Y + header.Height \ 2, 0))
+    End Sub
+
     Public Sub LogIn(ByVal name As String, ByVal password As String)
         Form.UsernameEntry.Text = name
         Form.PasswordEntry.Text = password
+        PutFocusIn(Form.PasswordEntry)
         Click(Form.LoginBtn)
     End Sub
 

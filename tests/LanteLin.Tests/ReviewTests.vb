@@ -40,7 +40,7 @@ Public Class ReviewTests
         form.SearchBatchCBox.SelectedItem = "B-1"
         Assert.Equal("1:Not Accepted 3:Not Accepted", Shown())
         form.StartDateTimePick.Value = #2/1/2026#
-        form.EndDateTimePick.Value = #4/1/2026#
+        form.EndDateTimePick.Value = #3/10/2026 8:00:00 AM#
         Assert.Equal("2:Not Accepted", Shown())
         form.EndDateTimePick.Value = #1/1/2026#
         Assert.Equal("2:Not Accepted", Shown())
@@ -69,9 +69,9 @@ Public Class ReviewTests
 
     <Fact>
     Public Sub DoubleClickingAHeaderHidesItsColumnAndAnotherButtonShowsAllAgain()
-        program.Raise(form.DataGridView4, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(3, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+        program.DoubleClickHeader(form.DataGridView4, 3, MouseButtons.Left)
         Assert.False(form.DataGridView4.Columns(3).Visible)
-        program.Raise(form.DataGridView4, "OnColumnHeaderMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 2, 0, 0, 0)))
+        program.DoubleClickHeader(form.DataGridView4, 0, MouseButtons.Right)
         Assert.True(form.DataGridView4.Columns.Cast(Of DataGridViewColumn).All(Function(c) c.Visible))
     End Sub
 End Class

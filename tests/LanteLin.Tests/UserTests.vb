@@ -62,12 +62,18 @@ Public Class UserTests
     End Sub
 
     <Fact>
-    Public Sub AnExpiredPasswordIsRefused()
-        Using program As New Program(Sub(p) p.AddUser("oper", "pass@word1", True, False, False, passwordAge:=91))
+    Public Sub AnExpiredPasswordIsRefusedUnlessExpiryIsOff()
+        Using program As New Program(Sub(p)
+                                         p.AddUser("oper", "pass@word1", True, False, False, passwordAge:=91)
+                                         p.AddUser("free", "pass@word1", True, False, False, passwordAge:=1000)
+                                         p.Query("UPDATE UserInfo SET UserPasswordExpiry = '0' WHERE UsrName = 'free'")
+                                     End Sub)
             program.Start()
             program.LogIn("oper", "pass@word1")
             Assert.Equal({"LoginPage"}, program.Pages())
             Assert.Contains("Your password is expired. Kindly update your password", program.Messages)
+            program.LogIn("free", "pass@word1")
+            Assert.Equal({"MeasurementPage"}, program.Pages())
         End Using
     End Sub
 
@@ -87,16 +93,23 @@ Public Class UserTests
     End Sub
 
     <Fact>
-    Public Sub ChangeMySettingsOpensTheOwnUserPageOnly()
+    Public Sub ChangeMySettingsOpensTheOwnUserPageOnlyAndSavesItsLimits()
         Using program As New Program(Sub(p) p.AddUser("boss", "pass@word1", False, False, True))
             program.Start()
+            program.LogIn("boss", "pass@word1")
+            program.Form.LoginToolStripMenuItem.PerformClick()
             program.Form.UsernameEntry.Text = "boss"
             program.Form.PasswordEntry.Text = "pass@word1"
+            program.PutFocusIn(program.Form.ChangeMySettingsBtn)
             program.Click(program.Form.ChangeMySettingsBtn)
             Assert.Equal({"UserPage"}, program.Pages())
             Assert.Equal("boss", program.Form.UserNameCBox.Text)
             Assert.False(program.Form.AddUserBtn.Enabled)
             Assert.Equal(1L, program.Events("Change my settings"))
+
+            program.Click(program.Form.UserSaveBtn)
+            Assert.Contains("User Data saved !", program.Messages)
+            Assert.Equal("90|8|5", program.Query("SELECT UserPasswordExpiry || '|' || UserMinimumChar || '|' || UserLogoutTime FROM UserInfo WHERE UsrName = 'boss'"))
         End Using
     End Sub
 
@@ -105,6 +118,7 @@ Public Class UserTests
         Using program As New Program(Sub(p) p.AddUser("oper", "pass@word1", True, False, False))
             program.Start()
             program.LogIn("oper", "pass@word1")
+            program.PutFocusIn(program.Form.TestNameEntry)
             program.Form.LoginToolStripMenuItem.PerformClick()
             program.Pump()
             Assert.Equal({"LoginPage"}, program.Pages())
@@ -112,6 +126,7 @@ Public Class UserTests
 
             program.LogIn("oper", "pass@word1")
             Assert.Equal({"MeasurementPage"}, program.Pages())
+            program.PutFocusIn(program.Form.TestNameEntry)
             program.Form.IdleTimer.Interval = 50
             program.Pump()
             Assert.Equal({"LoginPage"}, program.Pages())
@@ -159,9 +174,12 @@ Public Class UserTests
             program.Pump()
             program.Form.CheckBox2.Checked = True
             program.Form.PasswordResetHintTBox.Text = "Pet?"
+            program.Form.UserPasswordTBox.Text = "pass@word-of-25-letters!!"
+            program.Form.UserConfirmPasswordTBox.Text = "pass@word-of-25-letters!!"
+            program.Form.MinPassLengthTBox.Text = "25"
             program.Click(program.Form.UserSaveBtn)
             Assert.Contains("User Data saved !", program.Messages)
-            Assert.Equal(1L, program.Query("SELECT COUNT(*) FROM UserInfo WHERE UsrName = 'oper' AND UsrReviewer AND NOT UsrOperator"))
+            Assert.Equal(1L, program.Query("SELECT COUNT(*) FROM UserInfo WHERE UsrName = 'oper' AND UsrReviewer AND NOT UsrOperator AND UserMinimumChar = '25'"))
 
             program.Form.UserNameCBox.SelectedItem = "boss"
             program.Pump()
@@ -176,7 +194,9 @@ Public Class UserTests
     <Theory>
     <InlineData("PassRenewalTimeTBox", "5", "15")>
     <InlineData("PassRenewalTimeTBox", "abc", "0")>
+    <InlineData("PassRenewalTimeTBox", "999", "999")>
     <InlineData("MinPassLengthTBox", "30", "25")>
+    <InlineData("MinPassLengthTBox", "25", "25")>
     <InlineData("AutoLogoutTimeTBox", "0", "1")>
     <InlineData("AutoBackupTimeTBox", "2000", "999")>
     Public Sub TheBoxesOfTheUserAndAdminPagesKeepTheirRanges(ByVal box As String, ByVal typed As String, ByVal kept As String)
@@ -187,7 +207,7 @@ Public Class UserTests
             program.Raise(field, "OnValidating", New CancelEventArgs())
             program.Pump()
             Assert.Equal(kept, field.Text)
-            Assert.NotEmpty(program.Messages)
+            Assert.Equal(typed <> kept, program.Messages.Any())
         End Using
     End Sub
 End Class
