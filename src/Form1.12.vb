@@ -450,6 +450,12 @@ Partial Public Class Form1
                     CheckBox3.Checked = False
                 End If
 
+                If UserTable.Item(i).Item(UserTable.UserChangePasswordColumn.Ordinal) = True Then
+                    RefreshDetails.Checked = True
+                Else
+                    RefreshDetails.Checked = False
+                End If
+
                 FullNameEntry.Text = FixNull(UserTable.Item(i).Item(UserTable.UserFullNameColumn.Ordinal))
                 LocationEntry.Text = FixNull(UserTable.Item(i).Item(UserTable.UserLocationColumn.Ordinal))
 

@@ -409,7 +409,7 @@ Partial Public Class Form1
         End If
         StatusStrip1.Visible = False
 
-        Do Until Tab1.Controls.Count = 0
+        Do Until Tab1.Controls.Count = 0 Or (Tab1.Controls.Count = 1 And Tab1.Controls.Contains(LoginPage))
             Application.DoEvents()
         Loop
         EventsTrailTableAdapter1.Insert(OperatorName + " Logged out", Now(), OperatorName, "")

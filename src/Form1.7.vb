@@ -19,6 +19,8 @@ Partial Public Class Form1
                     Dialog.Label1.BackColor = Color.Transparent
                     Dialog.Label1.Text = "Do you really want to delete " & TagCBox.Text & " ?"
                     Dialog.OKBtn.Enabled = True
+                    ' Mono's ShowDialog keeps the result of the last run, so a close box would answer OK again.
+                    Dialog.DialogResult = Windows.Forms.DialogResult.None
                     If Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                         Me.ProductSettingsTableAdapter1.Delete(Data1.Item(Index).Item(Data1.ProdIDColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdModelColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdScaleColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdTagColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdSrNoColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdLocationColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdDefaultUsrIDColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdComPortColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdBaudrateColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdParityColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdDataBitsColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdStopBitsColumn.Ordinal), Data1.Item(Index).Item(Data1.ProdCalDueColumn.Ordinal))

@@ -80,11 +80,14 @@ Public Class InstrumentTests
 
     <Fact>
     Public Sub DeleteAsksFirst()
+        Fill("AB")
+        program.Click(form.AddInstruBtn)
         form.TagCBox.SelectedItem = "REFRA-1"
-        program.DialogAnswer = DialogResult.Cancel
+        program.DialogAnswer = DialogResult.None
         program.Click(form.InstrumentDeleteBtn)
         Assert.Contains("Do you really want to delete REFRA-1 ?", program.Messages)
         Assert.Equal(1L, Instruments("1"))
+        Assert.Equal(0L, program.Events("Deleted an instrument"))
 
         program.DialogAnswer = DialogResult.OK
         program.Click(form.InstrumentDeleteBtn)

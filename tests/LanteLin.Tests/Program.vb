@@ -5,8 +5,8 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' LanteLin's Form1 for one test: it runs in a folder of its own that holds a fresh copy of the
-''' built Data.mdb, and a timer answers each modal window it opens (Dialog with OK, an InputBox
-''' with Answer), keeping what each Dialog said in Messages.
+''' built Data.mdb, and a timer answers each modal window it opens (Dialog with DialogAnswer,
+''' OK unless set; an InputBox with Answer), keeping what each Dialog said in Messages.
 ''' </summary>
 Public Class Program
     Implements IDisposable
@@ -45,7 +45,12 @@ Public Class Program
             Dim message = TryCast(open, LanteLin.Dialog)
             If message IsNot Nothing Then
                 Messages.Add(message.Label1.Text)
-                message.DialogResult = DialogAnswer
+                If DialogAnswer = DialogResult.None Then
+                    ' As the window's close box does: closed with no result set.
+                    message.Close()
+                Else
+                    message.DialogResult = DialogAnswer
+                End If
             ElseIf TypeOf open Is PrintPreviewDialog Then
                 ' The preview is looked at for a while, then closed.
                 PreviewTicks += 1

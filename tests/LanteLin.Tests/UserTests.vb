@@ -131,6 +131,20 @@ Public Class UserTests
             program.Pump()
             Assert.Equal({"LoginPage"}, program.Pages())
             Assert.Equal(1L, program.Events("oper Auto Logout"))
+
+            ' Log Out on the login page; should it hang, the login page is taken away after 3 s to end it.
+            Dim hung = False
+            Using giveUp As New Timer With {.Interval = 3000}
+                AddHandler giveUp.Tick, Sub()
+                                            giveUp.Stop()
+                                            hung = True
+                                            program.Form.Tab1.Controls.Remove(program.Form.LoginPage)
+                                        End Sub
+                giveUp.Start()
+                program.Form.LoginToolStripMenuItem.PerformClick()
+            End Using
+            Assert.False(hung)
+            Assert.Equal({"LoginPage"}, program.Pages())
         End Using
     End Sub
 
@@ -167,6 +181,7 @@ Public Class UserTests
         Using program As New Program(Sub(p)
                                          p.AddUser("boss", "pass@word1", False, False, True)
                                          p.AddUser("oper", "pass@word1", True, False, False)
+                                         p.Query("UPDATE UserInfo SET UserChangePassword = 1 WHERE UsrName = 'oper'")
                                      End Sub)
             program.Start()
             program.LogIn("boss", "pass@word1")
@@ -179,7 +194,7 @@ Public Class UserTests
             program.Form.MinPassLengthTBox.Text = "25"
             program.Click(program.Form.UserSaveBtn)
             Assert.Contains("User Data saved !", program.Messages)
-            Assert.Equal(1L, program.Query("SELECT COUNT(*) FROM UserInfo WHERE UsrName = 'oper' AND UsrReviewer AND NOT UsrOperator AND UserMinimumChar = '25'"))
+            Assert.Equal(1L, program.Query("SELECT COUNT(*) FROM UserInfo WHERE UsrName = 'oper' AND UsrReviewer AND NOT UsrOperator AND UserMinimumChar = '25' AND UserChangePassword"))
 
             program.Form.UserNameCBox.SelectedItem = "boss"
             program.Pump()
