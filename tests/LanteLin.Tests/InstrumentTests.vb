@@ -80,6 +80,7 @@ Public Class InstrumentTests
 
     <Fact>
     Public Sub DeleteAsksFirst()
+        ' A message closed with OK first: Mono's ShowDialog would keep that result for the next run.
         Fill("AB")
         program.Click(form.AddInstruBtn)
         form.TagCBox.SelectedItem = "REFRA-1"
