@@ -149,11 +149,8 @@ Partial Public Class Form1
             ReviewIndex = 0
             Me.PrintDocument2.PrintController = New System.Drawing.Printing.StandardPrintController()
             Me.PrintDocument2.Print()
-
+            Me.EventsTrailTableAdapter1.Insert("Reviewer report printed", Now, OperatorName, "")
         End If
-
-        ' The trail entry is written even when the print dialog is cancelled.
-        Me.EventsTrailTableAdapter1.Insert("Reviewer report printed", Now, OperatorName, "")
 
     End Sub
 
@@ -222,10 +219,13 @@ Partial Public Class Form1
         On Error Resume Next
         ' The logo is centred vertically on the top margin line.
         e.Graphics.DrawImage(LogoImage, New Point(e.MarginBounds.Left, CInt(PgTop - LogoImage.Height / 2)))
+        ' Disposed once drawn, so a missing second logo file does not bring this one back.
+        LogoImage.Dispose()
         On Error Resume Next
         LogoImage = System.Drawing.Image.FromFile("PrnSoftLogo.jpg")
         On Error Resume Next
         e.Graphics.DrawImageUnscaled(LogoImage, New Point(e.MarginBounds.Right - LogoImage.Width, CInt(PgTop - LogoImage.Height / 2)))
+        LogoImage.Dispose()
         PgTop = PgTop + LineHeight
 
         PgTop = PgTop + LineHeight
@@ -423,7 +423,7 @@ Partial Public Class Form1
         ' Pages continue while rows remain past ReviewIndex. The reset at the end lets a later
         ' preview or print start again from the first row.
         If ReviewIndex < Me.DataGridView4.Rows.Count Then
-            PageIndex = PageIndex + 1
+            PageIndexReview = PageIndexReview + 1
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -255,9 +255,9 @@ AfterUpdate:
                 UserInfoRow(UserInfoTable.UserLogoutTimeColumn.Ordinal) = 1
             End If
             UserInfoRow(UserInfoTable.UserChangePasswordColumn.Ordinal) = True
-            EventsTrailTableAdapter1.Insert("New user addition", Now, OperatorName, UserNameCBox.Text)
             UserInfoTable.Rows.Add(UserInfoRow)
             UserInfoTableAdapter1.Update(UserInfoTable)
+            EventsTrailTableAdapter1.Insert("New user addition", Now, OperatorName, UserNameCBox.Text)
 
             UserNameCBox.Items.Add(UserInfoRow(UserInfoTable.UsrNameColumn.Ordinal))
             SearchOperator.Items.Add(UserInfoRow(UserInfoTable.UsrNameColumn.Ordinal))

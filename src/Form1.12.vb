@@ -127,10 +127,8 @@ Partial Public Class Form1
             AuditIndex = 0
             PrintDocument3.PrintController = New System.Drawing.Printing.StandardPrintController()
             PrintDocument3.Print()
+            EventsTrailTableAdapter1.Insert("Audit trail printed", Now, OperatorName, "")
         End If
-
-        ' This is logged whether or not the print dialog was accepted.
-        EventsTrailTableAdapter1.Insert("Audit trail printed", Now, OperatorName, "")
 
     End Sub
 
@@ -193,11 +191,14 @@ Partial Public Class Form1
         On Error Resume Next
         ' The logo is centred vertically on the top margin line.
         e.Graphics.DrawImage(PrntImage, New Point(nRectangle.Left, CInt(yLine - (PrntImage.Height / 2))))
+        ' Disposed once drawn, so a missing second logo file does not bring this one back.
+        PrntImage.Dispose()
 
         On Error Resume Next
         PrntImage = System.Drawing.Image.FromFile("PrnSoftLogo.jpg")
         On Error Resume Next
         e.Graphics.DrawImageUnscaled(PrntImage, New Point(nRectangle.Right - PrntImage.Width, CInt(yLine - (PrntImage.Height / 2))))
+        PrntImage.Dispose()
 
         yLine = yLine + LineHeight
         yLine = yLine + LineHeight
@@ -342,7 +343,7 @@ Partial Public Class Form1
         ' Resetting to 0 on the last page lets a later rendering of the same document, such as
         ' printing from the preview, start from the first row again.
         If AuditIndex < DataGridView5.Rows.Count Then
-            PageIndex = PageIndex + 1
+            PageIndexReview = PageIndexReview + 1
             e.HasMorePages = True
         Else
             e.HasMorePages = False

@@ -270,6 +270,7 @@ Partial Public Class Form1
                 Dialog.ShowDialog()
             ElseIf Val(AutoBackupTimeTBox.Text) < 1 Then
                 AutoBackupTimeTBox.Text = 1
+                iAutoBackupTime = 1
                 SettingsTableAdapter1.Insert(iAutoBackupTime, strBackupPath, dtBackupDate)
                 Dialog.Panel2.BackColor = Color.Transparent
                 Dialog.Label1.Text = "Auto backup time can not be less than 1 day .. ."
@@ -277,6 +278,7 @@ Partial Public Class Form1
                 Dialog.ShowDialog()
             ElseIf Val(AutoBackupTimeTBox.Text) > 999 Then
                 AutoBackupTimeTBox.Text = 999
+                iAutoBackupTime = 999
                 SettingsTableAdapter1.Insert(iAutoBackupTime, strBackupPath, dtBackupDate)
                 Dialog.Panel2.BackColor = Color.Transparent
                 Dialog.Label1.Text = "Auto backup time can not be more than 999 days .. ."

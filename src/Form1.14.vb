@@ -88,7 +88,7 @@ Partial Public Class Form1
                     End If
                     If (ForgotPasswordBtn.Checked = True) Then       'verify whether user knows the answer to security hint
 
-                        If InputBox("Answer the following -" & vbCrLf & my_table.Item(index).Item(my_table.UserHintColumn.Ordinal), "Reset forgotten password", "") = my_table.Item(index).Item(my_table.UserAnswerColumn.Ordinal) Then
+                        If my_table.Item(index).Item(my_table.UsrFailedlAtemptsColumn.Ordinal) <= 5 AndAlso InputBox("Answer the following -" & vbCrLf & my_table.Item(index).Item(my_table.UserHintColumn.Ordinal), "Reset forgotten password", "") = my_table.Item(index).Item(my_table.UserAnswerColumn.Ordinal) Then
                             Dim tempPassword As String = NewTemporaryPassword()
                             my_table.Item(index).Item(my_table.UsrPasswordColumn.Ordinal) = tempPassword  'reset password
                             my_table.Rows(index).Item(my_table.UserChangePasswordColumn.Ordinal) = True 'Force user to change password on next login
@@ -107,6 +107,7 @@ Partial Public Class Form1
                     my_table.Item(index).Item(my_table.UsrFailedlAtemptsColumn.Ordinal) = my_table.Item(index).Item(my_table.UsrFailedlAtemptsColumn.Ordinal) + 1
                     UserInfoTableAdapter1.Update(my_table.Rows(index))
                     If my_table.Item(index).Item(my_table.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                        EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now, UsernameEntry.Text, "")
                         UsernameEntry.Text = ""
                         UsernameEntry.Enabled = False
                         PasswordEntry.Text = ""
@@ -120,13 +121,13 @@ Partial Public Class Form1
                         Dialog.ShowDialog()
                         UsernameEntry.Text = ""
                         PasswordEntry.Text = ""
-                        EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now, UsernameEntry.Text, "")
                         Exit Sub
                     End If
                 End If
 
             Next
             If LoginRetry > 5 Then
+                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now, UsernameEntry.Text, "")
                 UsernameEntry.Text = ""
                 UsernameEntry.Enabled = False
                 PasswordEntry.Text = ""
@@ -137,7 +138,6 @@ Partial Public Class Form1
                 Dialog.Panel2.BackColor = System.Drawing.Color.Transparent
                 Dialog.OKBtn.Enabled = True
                 Dialog.Label1.Text = "Maximum number of unsuccessful attempts exceeded ..  Login disabled for a minute !!  Contact Administrator"
-                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now, UsernameEntry.Text, "")
                 Dialog.ShowDialog()
                 UsernameEntry.Text = ""
                 PasswordEntry.Text = ""
@@ -390,7 +390,7 @@ Partial Public Class Form1
                         End If
                     Next index3
                     If SampleDupCheck = False Then
-                        SearchBatchCBox.Items.Add(my_table.Item(index2).Item(my_table.BatchNoColumn.Ordinal))
+                        SearchBatchCBox.Items.Add(my_table.Item(index2).Item(my_table.BatchNoColumn.Ordinal).ToString())
                         SampleNameCounter = SampleNameCounter + 1
                         If SampleNameCounter > 25 Then Exit For
                     End If
@@ -441,7 +441,7 @@ Partial Public Class Form1
     Public Shared Function FixNullDate(ByVal dbvalue As Object) As DateTime
 
         If dbvalue Is DBNull.Value Then
-            Return ("#01/01/2000 00:00:00 PM#")
+            Return #1/1/2000 12:00:00 PM#
 
         Else
             Return CType(dbvalue, DateTime)
@@ -472,9 +472,8 @@ Partial Public Class Form1
             PageIndexReview = 1
             PrintDocument4.PrintController = New System.Drawing.Printing.StandardPrintController()
             PrintDocument4.Print()
-
+            EventsTrailTableAdapter1.Insert("Reviewer Single Page printed", Now, OperatorName, "")
         End If
-        EventsTrailTableAdapter1.Insert("Reviewer Single Page printed", Now, OperatorName, "")
 
     End Sub
 

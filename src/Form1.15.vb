@@ -64,12 +64,15 @@ Partial Public Class Form1
             ' MarginBounds.Top.
             e.Graphics.DrawImage(LogoImage, _
             New Point(e.MarginBounds.Left, CInt(Y - LogoImage.Height / 2)))
+            ' Disposed once drawn, so a missing second logo file does not bring this one back.
+            LogoImage.Dispose()
             ' Print Software Logo
             On Error Resume Next
             LogoImage = System.Drawing.Image.FromFile("PrnSoftLogo.jpg")
             On Error Resume Next
             e.Graphics.DrawImageUnscaled(LogoImage, _
             New Point(e.MarginBounds.Right - LogoImage.Width, CInt(Y - LogoImage.Height / 2)))
+            LogoImage.Dispose()
             Y = Y + Spacing
             Y = Y + Spacing
 
@@ -307,11 +310,14 @@ Partial Public Class Form1
     Private Sub AutoBackupTimeTBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoBackupTimeTBox.LostFocus
         ' Val reads leading digits and gives 0 for empty or non-numeric text, so "12 min" becomes
         ' 12 and "abc" becomes 0. CInt then rounds any fraction.
-        iAutoBackupTime = CInt(Val(AutoBackupTimeTBox.Text))
-        ' Every focus loss inserts a new Settings row, even when the text has not changed. The
-        ' backup path and date are written as currently held. CShort throws OverflowException
-        ' above 32767.
-        SettingsTableAdapter1.Insert(CShort(iAutoBackupTime), strBackupPath, dtBackupDate)
+        Try
+            iAutoBackupTime = CInt(Val(AutoBackupTimeTBox.Text))
+            ' Every focus loss inserts a new Settings row, even when the text has not changed. The
+            ' backup path and date are written as currently held. A number above 32767 does not
+            ' fit, so nothing is stored here; Validating stores 999 for it.
+            SettingsTableAdapter1.Insert(CShort(iAutoBackupTime), strBackupPath, dtBackupDate)
+        Catch
+        End Try
     End Sub
 #End Region
 

@@ -247,7 +247,7 @@ Partial Public Class Form1
                     Else
 
                         If ForgotPasswordBtn.Checked = True Then
-                            If InputBox("Answer the following -" & ControlChars.NewLine & UserInfo.Item(Temp).Item(UserInfo.UserHintColumn.Ordinal), "Reset forgotten password") = UserInfo.Item(Temp).Item(UserInfo.UserAnswerColumn.Ordinal) Then
+                            If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) <= 5 AndAlso InputBox("Answer the following -" & ControlChars.NewLine & UserInfo.Item(Temp).Item(UserInfo.UserHintColumn.Ordinal), "Reset forgotten password") = UserInfo.Item(Temp).Item(UserInfo.UserAnswerColumn.Ordinal) Then
                                 Dim ResetPassword As String = NewResetPassword()
                                 UserInfo.Item(Temp).Item(UserInfo.UsrPasswordColumn.Ordinal) = ResetPassword
                                 dialog.Label1.BackColor = Color.Transparent
@@ -266,6 +266,7 @@ Partial Public Class Form1
                                 UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
                                 UserInfoTableAdapter1.Update(UserInfo.Rows(Temp))
                                 If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                                    EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                     UsernameEntry.Text = ""
                                     UsernameEntry.Enabled = False
                                     PasswordEntry.Text = ""
@@ -280,7 +281,6 @@ Partial Public Class Form1
 
                                     UsernameEntry.Text = ""
                                     PasswordEntry.Text = ""
-                                    EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                     LoginRetry = 0
                                     Exit Sub
                                 End If
@@ -290,6 +290,7 @@ Partial Public Class Form1
                             UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
                             UserInfoTableAdapter1.Update(UserInfo.Rows(Temp))
                             If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                 UsernameEntry.Text = ""
                                 UsernameEntry.Enabled = False
                                 PasswordEntry.Text = ""
@@ -304,7 +305,6 @@ Partial Public Class Form1
 
                                 UsernameEntry.Text = ""
                                 PasswordEntry.Text = ""
-                                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                 LoginRetry = 0
                                 Exit Sub
                             End If
@@ -314,7 +314,7 @@ Partial Public Class Form1
                 End If
             Next
             If LoginRetry > 5 Then
-
+                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                 UsernameEntry.Text = ""
                 UsernameEntry.Enabled = False
                 PasswordEntry.Text = ""
@@ -325,7 +325,6 @@ Partial Public Class Form1
                 dialog.Label1.BackColor = Color.Transparent
                 dialog.OKBtn.Enabled = False
                 dialog.Label1.Text = "Maximum number of unsuccessful attempts exceeded..  Login disabled for a minute !! Contact Administrator"
-                EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                 dialog.ShowDialog()
 
                 UsernameEntry.Text = ""

@@ -129,6 +129,7 @@ Partial Public Class Form1
 
                 If UserPasswordTBox.Text <> "" Then
                     Data1.Item(Index).Item(Data1.UsrPasswordColumn.Ordinal) = UserPasswordTBox.Text
+                    Data1.Item(Index).Item(Data1.UsrPasswordChangeColumn.Ordinal) = Now  'record date of password change
                     Me.EventsTrailTableAdapter1.Insert("Password changed", Now, OperatorName, "For " & UserNameCBox.Text)
                 End If
 
@@ -192,8 +193,6 @@ Partial Public Class Form1
 
                 If UserNameCBox.Enabled = False Then Data1.Item(Index).Item(Data1.UserChangePasswordColumn.Ordinal) = False
 
-                Data1.Item(Index).Item(Data1.UsrPasswordChangeColumn.Ordinal) = Now  'record date of password change
-
                 If Not (Data1.Item(Index).Item(Data1.UserFullNameColumn.Ordinal) = FullNameEntry.Text) Then
                     Data1.Item(Index).Item(Data1.UserFullNameColumn.Ordinal) = FullNameEntry.Text
                     Me.EventsTrailTableAdapter1.Insert("Full name changed", Now, OperatorName, "For " & UserNameCBox.Text)
@@ -229,13 +228,13 @@ Partial Public Class Form1
                     Me.EventsTrailTableAdapter1.Insert("Auto logout time changed", Now, OperatorName, "For " & UserNameCBox.Text)
                 End If
 
+                Me.UserInfoTableAdapter1.Update(Data1)
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.Label1.Text = "User Data saved !"
                 Dialog.OKBtn.Enabled = False
                 Dialog.ShowDialog()
 
                 Me.EventsTrailTableAdapter1.Insert("User data saved", Now, OperatorName, "For " & UserNameCBox.Text)
-                Me.UserInfoTableAdapter1.Update(Data1)
             End If
             LoadDataBase()
         Catch

@@ -35,7 +35,7 @@ Partial Public Class Form1
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.OKBtn.Enabled = False
                 Dialog.Label1.Text = "Creating new instrument .. ."
-                Dialog.ShowDialog()
+                Dialog.Show()
                 NewBlank = True
                 ProductSettingsRow1 = ProductSettingsDAtaTable1.NewProductSettingsRow
                 ' New instruments need a tag and model of at least 4 characters after trimming.
@@ -93,6 +93,7 @@ Partial Public Class Form1
                 If SetParityCBox.Text = "" Then SetParityCBox.Text = "None"
                 If SetDatabitsCBox.Text = "" Then SetDatabitsCBox.Text = "8"
                 If SetStopbitsCBox.Text = "" Then SetStopbitsCBox.Text = "1"
+                Dialog.Close()
 
                 ProductSettingsDAtaTable1.AddProductSettingsRow(ProductSettingsRow1)
                 ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdModelColumn.Ordinal) = ModelnameCBox.Text
@@ -225,9 +226,8 @@ Partial Public Class Form1
             PageIndex = 1
             PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
             PrintDocument1.Print()
+            EventsTrailTableAdapter1.Insert("Single sample report printed", Now(), OperatorName, "")
         End If
-        ' This runs whether or not the print dialog was confirmed.
-        EventsTrailTableAdapter1.Insert("Single sample report printed", Now(), OperatorName, "")
     End Sub
 
 End Class

@@ -69,12 +69,15 @@ Partial Public Class Form1
             ' The logo is centred vertically on the top margin, so half of it sits above the
             ' margin.
             e.Graphics.DrawImage(PrnImage, New Point(e.MarginBounds.Left, YPos - (PrnImage.Height / 2)))
+            ' Disposed once drawn, so a missing second logo file does not bring this one back.
+            PrnImage.Dispose()
 
             On Error Resume Next
             PrnImage = Image.FromFile("PrnSoftLogo.jpg")
             On Error Resume Next
 
             e.Graphics.DrawImageUnscaled(PrnImage, New Point(e.MarginBounds.Right - PrnImage.Width, YPos - (PrnImage.Height / 2)))
+            PrnImage.Dispose()
 
             YPos += intLength
 

@@ -39,6 +39,15 @@ Public Class BackupTests
             program.Form.AutoBackupTimeTBox.Text = "3"
             program.Raise(program.Form.AutoBackupTimeTBox, "OnLostFocus", EventArgs.Empty)
             Assert.Equal("3|/srv/backups", program.Query("SELECT AutoBackTime || '|' || BackupPath FROM Settings ORDER BY rowid DESC LIMIT 1"))
+
+            ' Days out of range are stored as the box shows them once it is left.
+            For Each typed In {"40000", "0.5"}
+                program.Form.AutoBackupTimeTBox.Text = typed
+                program.Raise(program.Form.AutoBackupTimeTBox, "OnLostFocus", EventArgs.Empty)
+                program.Raise(program.Form.AutoBackupTimeTBox, "OnValidating", New ComponentModel.CancelEventArgs())
+                program.Pump()
+                Assert.Equal(program.Form.AutoBackupTimeTBox.Text, CStr(program.Query("SELECT AutoBackTime FROM Settings ORDER BY rowid DESC LIMIT 1")))
+            Next
         End Using
     End Sub
 

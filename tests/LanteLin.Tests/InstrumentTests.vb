@@ -54,9 +54,15 @@ Public Class InstrumentTests
 
     <Fact>
     Public Sub SaveCreatesANewInstrumentAndUpdatesAKnownOneThenMeasurementGoesOn()
+        Fill("AB")
+        program.Click(form.InstrumentSaveBtn)
+        Assert.Contains("Tag/ID name too small. Please update .. .", program.Messages)
         Fill("REFRA-2")
         program.Click(form.InstrumentSaveBtn)
         Assert.Equal(1L, program.Events("A new instrument added"))
+        ' The progress message waits for no answer, and is closed once the checks have passed.
+        Assert.DoesNotContain("Creating new instrument .. .", program.Messages)
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of LanteLin.Dialog)(), Function(d) d.Visible)
         Assert.Equal(1L, Instruments("ProdTag = 'REFRA-2' AND ProdCalDue LIKE '2030-06-30%'"))
 
         form.TagCBox.SelectedItem = "REFRA-1"

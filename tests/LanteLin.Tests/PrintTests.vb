@@ -94,6 +94,18 @@ Public Class PrintTests
     End Sub
 
     <Theory>
+    <InlineData("MeasurementPage", "DataGridView1", "SinglePrint", "Single sample report printed")>
+    <InlineData("ReviewPage", "DataGridView4", "ReviewerPrint", "Reviewer report printed")>
+    <InlineData("ReviewPage", "DataGridView4", "ReviewSinglePage", "Reviewer Single Page printed")>
+    <InlineData("AuditTrailPage", "DataGridView5", "AuditPrintBtn", "Audit trail printed")>
+    Public Sub ACancelledPrintDialogIsNotAudited(ByVal page As String, ByVal grid As String, ByVal button As String, ByVal printed As String)
+        SelectRows(program.Member(page), program.Member(grid), 0)
+        program.DialogAnswer = DialogResult.Cancel
+        program.Click(program.Member(button))
+        Assert.Equal(0L, program.Events(printed))
+    End Sub
+
+    <Theory>
     <InlineData("MeasurementPage", "DataGridView1", "SinglePrint", "PrintDocument1", 700)>
     <InlineData("ReviewPage", "DataGridView4", "ReviewerPrint", "PrintDocument2", 600)>
     <InlineData("ReviewPage", "DataGridView4", "ReviewSinglePage", "PrintDocument4", 700)>

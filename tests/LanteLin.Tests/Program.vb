@@ -6,7 +6,8 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' LanteLin's Form1 for one test: it runs in a folder of its own that holds a fresh copy of the
 ''' built Data.mdb, and a timer answers each modal window it opens (Dialog with DialogAnswer,
-''' OK unless set; an InputBox with Answer), keeping what each Dialog said in Messages.
+''' OK unless set; an InputBox with Answer; others with OK, or Cancel where DialogAnswer is
+''' Cancel), keeping what each Dialog said in Messages.
 ''' </summary>
 Public Class Program
     Implements IDisposable
@@ -57,6 +58,8 @@ Public Class Program
                 If PreviewTicks < 15 Then Continue For
                 PreviewTicks = 0
                 open.Close()
+            ElseIf DialogAnswer = DialogResult.Cancel AndAlso open.CancelButton IsNot Nothing Then
+                open.CancelButton.PerformClick()
             ElseIf open.AcceptButton IsNot Nothing Then
                 If Answer IsNot Nothing Then
                     For Each box In AllControls(open).OfType(Of TextBox)()

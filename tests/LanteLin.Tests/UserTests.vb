@@ -38,14 +38,24 @@ Public Class UserTests
             Next
             program.LogIn("oper", "wrong")
             Assert.False(program.Form.LoginBtn.Enabled)
-            Assert.Equal(1L, program.Events("Too many unsuccessful attempts"))
+            Assert.Equal(1L, Lockouts(program, "oper"))
             program.Form.LoginDisableTimer.Interval = 50
             program.Pump()
             Assert.True(program.Form.LoginBtn.Enabled)
             program.LogIn("oper", "pass@word1")
             Assert.Equal({"LoginPage"}, program.Pages())
+
+            program.Form.UsernameEntry.Text = "oper"
+            program.Form.PasswordEntry.Text = "wrong"
+            program.Click(program.Form.ChangeMySettingsBtn)
+            Assert.Equal(2L, Lockouts(program, "oper"))
         End Using
     End Sub
+
+    ''' <summary>The lockouts that the audit trail holds under the name.</summary>
+    Private Shared Function Lockouts(ByVal program As Program, ByVal name As String) As Long
+        Return program.Query("SELECT COUNT(*) FROM EventsTrail WHERE EventName = 'Too many unsuccessful attempts' AND EventOwner = ?", name)
+    End Function
 
     <Fact>
     Public Sub UnknownNamesPastFiveLockTheLogin()
@@ -58,6 +68,13 @@ Public Class UserTests
             Assert.True(program.Form.LoginBtn.Enabled)
             program.LogIn("nobody", "x")
             Assert.False(program.Form.LoginBtn.Enabled)
+            Assert.Equal(1L, Lockouts(program, "nobody"))
+
+            For attempt = 1 To 7
+                program.Form.UsernameEntry.Text = "nobody"
+                program.Click(program.Form.ChangeMySettingsBtn)
+            Next
+            Assert.Equal(2L, Lockouts(program, "nobody"))
         End Using
     End Sub
 
@@ -89,6 +106,17 @@ Public Class UserTests
             Assert.Contains("Password for oper reset to " & password & ". Change it immediately", program.Messages)
             program.LogIn("oper", password)
             Assert.Equal({"UserPage"}, program.Pages())
+
+            ' A locked account is not reset, from the login or from Change My Settings.
+            program.Form.LoginToolStripMenuItem.PerformClick()
+            program.Query("UPDATE UserInfo SET UsrFailedlAtempts = 6 WHERE UsrName = 'oper'")
+            program.Form.ForgotPasswordBtn.Checked = True
+            program.LogIn("oper", "forgotten")
+            Assert.Contains("Maximum number of unsuccessful attempts exceeded..  Login disabled !! Contact Administrator", program.Messages)
+            program.Form.ForgotPasswordBtn.Checked = True
+            program.Form.UsernameEntry.Text = "oper"
+            program.Click(program.Form.ChangeMySettingsBtn)
+            Assert.Equal(password, program.Query("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'oper'"))
         End Using
     End Sub
 
@@ -107,8 +135,10 @@ Public Class UserTests
             Assert.False(program.Form.AddUserBtn.Enabled)
             Assert.Equal(1L, program.Events("Change my settings"))
 
+            Dim passwordChanged = program.Query("SELECT UsrPasswordChange FROM UserInfo WHERE UsrName = 'boss'")
             program.Click(program.Form.UserSaveBtn)
             Assert.Contains("User Data saved !", program.Messages)
+            Assert.Equal(passwordChanged, program.Query("SELECT UsrPasswordChange FROM UserInfo WHERE UsrName = 'boss'"))
             Assert.Equal("90|8|5", program.Query("SELECT UserPasswordExpiry || '|' || UserMinimumChar || '|' || UserLogoutTime FROM UserInfo WHERE UsrName = 'boss'"))
         End Using
     End Sub
