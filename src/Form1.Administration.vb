@@ -364,7 +364,7 @@ AfterUpdate:
         BackupPathTBox.Enabled = False
         BackupBtn.Enabled = False
         BrowseBakBtn.Enabled = False
-        RestorePathBtn.Enabled = False
+        RestorePathTBox.Enabled = False
         RestoreBtn.Enabled = False
         BrowseResBtn.Enabled = False
         Label11.Visible = False
@@ -395,7 +395,7 @@ AfterUpdate:
         BackupPathTBox.Enabled = True
         BackupBtn.Enabled = True
         BrowseBakBtn.Enabled = True
-        RestorePathBtn.Enabled = True
+        RestorePathTBox.Enabled = True
         RestoreBtn.Enabled = True
         BrowseResBtn.Enabled = True
         Label11.Visible = True
@@ -432,7 +432,7 @@ AfterUpdate:
         FolderBrowser1.RootFolder = Environment.SpecialFolder.Desktop
         FolderBrowser1.ShowNewFolderButton = True
         If FolderBrowser1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            RestorePathBtn.Text = FolderBrowser1.SelectedPath
+            RestorePathTBox.Text = FolderBrowser1.SelectedPath
         End If
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     <Global.System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeAuditAdminLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
@@ -343,7 +343,7 @@ Partial Public Class Form1
         Me.TableLayoutPanel28.Controls.Add(Me.BrowseBakBtn, 2, 0)
         Me.TableLayoutPanel28.Controls.Add(Me.BackupBtn, 2, 1)
         Me.TableLayoutPanel28.Controls.Add(Me.Label17, 0, 3)
-        Me.TableLayoutPanel28.Controls.Add(Me.RestorePathBtn, 1, 3)
+        Me.TableLayoutPanel28.Controls.Add(Me.RestorePathTBox, 1, 3)
         Me.TableLayoutPanel28.Controls.Add(Me.RestoreBtn, 2, 4)
         Me.TableLayoutPanel28.Controls.Add(Me.BrowseResBtn, 2, 3)
         Me.TableLayoutPanel28.Controls.Add(Me.Label20, 0, 6)
@@ -427,15 +427,15 @@ Partial Public Class Form1
         Me.Label17.TabIndex = 3
         Me.Label17.Text = "Restore From"
         '
-        'RestorePathBtn
+        'RestorePathTBox
         '
-        Me.RestorePathBtn.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RestorePathBtn.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RestorePathBtn.Location = New System.Drawing.Point(255, 157)
-        Me.RestorePathBtn.Name = "RestorePathBtn"
-        Me.RestorePathBtn.Size = New System.Drawing.Size(592, 27)
-        Me.RestorePathBtn.TabIndex = 4
-        Me.SpecialTooltip.SetToolTip(Me.RestorePathBtn, "Path / Directory from which the latest data file is loaded")
+        Me.RestorePathTBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RestorePathTBox.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RestorePathTBox.Location = New System.Drawing.Point(255, 157)
+        Me.RestorePathTBox.Name = "RestorePathTBox"
+        Me.RestorePathTBox.Size = New System.Drawing.Size(592, 27)
+        Me.RestorePathTBox.TabIndex = 4
+        Me.SpecialTooltip.SetToolTip(Me.RestorePathTBox, "Path / Directory from which the latest data file is loaded")
         '
         'RestoreBtn
         '

@@ -56,7 +56,7 @@ Partial Class Form1
         Me.ReadingTemp = New System.Windows.Forms.Label
         Me.ReadingTime = New System.Windows.Forms.Label
         Me.ReadingDate = New System.Windows.Forms.Label
-        Me.ReadingDateLable = New System.Windows.Forms.Label
+        Me.ReadingDateLabel = New System.Windows.Forms.Label
         Me.ReadingTempLabel = New System.Windows.Forms.Label
         Me.ReadingTimeLabel = New System.Windows.Forms.Label
         Me.TableLayoutPanel5 = New System.Windows.Forms.TableLayoutPanel
@@ -226,7 +226,7 @@ Partial Class Form1
         Me.BrowseBakBtn = New System.Windows.Forms.Button
         Me.BackupBtn = New System.Windows.Forms.Button
         Me.Label17 = New System.Windows.Forms.Label
-        Me.RestorePathBtn = New System.Windows.Forms.TextBox
+        Me.RestorePathTBox = New System.Windows.Forms.TextBox
         Me.RestoreBtn = New System.Windows.Forms.Button
         Me.BrowseResBtn = New System.Windows.Forms.Button
         Me.Label20 = New System.Windows.Forms.Label
@@ -877,7 +877,7 @@ Partial Class Form1
         Me.TableLayoutPanel3.Controls.Add(Me.ReadingTemp, 2, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.ReadingTime, 1, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.ReadingDate, 0, 1)
-        Me.TableLayoutPanel3.Controls.Add(Me.ReadingDateLable, 0, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.ReadingDateLabel, 0, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.ReadingTempLabel, 2, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.ReadingTimeLabel, 1, 0)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Top
@@ -931,17 +931,17 @@ Partial Class Form1
         Me.ReadingDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.SpecialTooltip.SetToolTip(Me.ReadingDate, "Date of the measurement")
         '
-        'ReadingDateLable
+        'ReadingDateLabel
         '
-        Me.ReadingDateLable.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ReadingDateLable.AutoSize = True
-        Me.ReadingDateLable.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReadingDateLable.Location = New System.Drawing.Point(8, 6)
-        Me.ReadingDateLable.Name = "ReadingDateLable"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        Me.ReadingDateLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ReadingDateLabel.AutoSize = True
+        Me.ReadingDateLabel.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ReadingDateLabel.Location = New System.Drawing.Point(8, 6)
+        Me.ReadingDateLabel.Name = "ReadingDateLabel"
+        InitializeMeasurementReviewLayout()
+        InitializeInstrumentUserLayout()
+        InitializeAuditAdminLayout()
+        InitializeFormLayout()
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeFormLayout()
 
         'Form
         Dim resourceForm As New System.ComponentModel.ComponentResourceManager(GetType(Form1))

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Private Sub InstrumentSaveBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstrumentSaveBtn.Click
         Dim i As Int16
-        Dim ProductSettingsDAtaTable1 As New DataSet1.ProductSettingsDataTable
+        Dim ProductSettingsDataTable1 As New DataSet1.ProductSettingsDataTable
         Dim ProductSettingsRow1 As DataSet1.ProductSettingsRow
         Dim NewBlank As Boolean
 
@@ -20,24 +20,24 @@ Partial Public Class Form1
             NewBlank = False
             ' The table is refilled from the database on every save so the tag lookup sees rows
             ' saved elsewhere.
-            ProductSettingsTableAdapter1.Fill(ProductSettingsDAtaTable1)
-            DataGridView3.DataSource = ProductSettingsDAtaTable1
+            ProductSettingsTableAdapter1.Fill(ProductSettingsDataTable1)
+            DataGridView3.DataSource = ProductSettingsDataTable1
             ' A match leaves i at that row. Otherwise the loop runs out and i equals Rows.Count,
             ' which marks the tag as new. Because i is Int16, the table must stay under 32767
             ' rows.
-            For i = 0 To ProductSettingsDAtaTable1.Rows.Count - 1
-                If TagCBox.Text = ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdTagColumn.Ordinal) Then Exit For
+            For i = 0 To ProductSettingsDataTable1.Rows.Count - 1
+                If TagCBox.Text = ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdTagColumn.Ordinal) Then Exit For
             Next
             ' After an unmatched search i equals the row count, so the appended row lands at index
             ' i. With 5 rows, i ends at 5 and the new row becomes row 5, which the assignments
             ' below write into.
-            If i = ProductSettingsDAtaTable1.Rows.Count Then
+            If i = ProductSettingsDataTable1.Rows.Count Then
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.OKBtn.Enabled = False
                 Dialog.Label1.Text = "Creating new instrument .. ."
                 Dialog.Show()
                 NewBlank = True
-                ProductSettingsRow1 = ProductSettingsDAtaTable1.NewProductSettingsRow
+                ProductSettingsRow1 = ProductSettingsDataTable1.NewProductSettingsRow
                 ' New instruments need a tag and model of at least 4 characters after trimming.
                 ' Serial number and location are checked untrimmed, so 4 spaces pass.
                 If Len(Trim(TagCBox.Text)) < 4 Then
@@ -95,21 +95,21 @@ Partial Public Class Form1
                 If SetStopbitsCBox.Text = "" Then SetStopbitsCBox.Text = "1"
                 Dialog.Close()
 
-                ProductSettingsDAtaTable1.AddProductSettingsRow(ProductSettingsRow1)
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdModelColumn.Ordinal) = ModelnameCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdSrNoColumn.Ordinal) = SrNoTBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdLocationColumn.Ordinal) = LocationTBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdTagColumn.Ordinal) = TagCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdComPortColumn.Ordinal) = SelectComPortCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdBaudrateColumn.Ordinal) = SetBaudrateCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdParityColumn.Ordinal) = SetParityCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdDataBitsColumn.Ordinal) = SetDatabitsCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdStopBitsColumn.Ordinal) = SetStopbitsCBox.Text
+                ProductSettingsDataTable1.AddProductSettingsRow(ProductSettingsRow1)
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdModelColumn.Ordinal) = ModelnameCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdSrNoColumn.Ordinal) = SrNoTBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdLocationColumn.Ordinal) = LocationTBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdTagColumn.Ordinal) = TagCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdComPortColumn.Ordinal) = SelectComPortCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdBaudrateColumn.Ordinal) = SetBaudrateCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdParityColumn.Ordinal) = SetParityCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdDataBitsColumn.Ordinal) = SetDatabitsCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdStopBitsColumn.Ordinal) = SetStopbitsCBox.Text
                 ' .Date drops the time of day, so the stored due date always has a midnight time.
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdCalDueColumn.Ordinal) = DateTimePicker1.Value.Date
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdCalDueColumn.Ordinal) = DateTimePicker1.Value.Date
                 ' The adapter writes only the rows whose state changed, so the new row is sent as
                 ' an insert.
-                ProductSettingsTableAdapter1.Update(ProductSettingsDAtaTable1)
+                ProductSettingsTableAdapter1.Update(ProductSettingsDataTable1)
                 ' The new tag is added to the dropdown so it can be chosen again without reloading
                 ' the form.
                 TagCBox.Items.Add(TagCBox.Text)
@@ -149,17 +149,17 @@ Partial Public Class Form1
                     Exit Sub
                 End If
 
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdModelColumn.Ordinal) = ModelnameCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdSrNoColumn.Ordinal) = SrNoTBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdLocationColumn.Ordinal) = LocationTBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdTagColumn.Ordinal) = TagCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdComPortColumn.Ordinal) = SelectComPortCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdBaudrateColumn.Ordinal) = SetBaudrateCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdParityColumn.Ordinal) = SetParityCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdDataBitsColumn.Ordinal) = SetDatabitsCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdStopBitsColumn.Ordinal) = SetStopbitsCBox.Text
-                ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdCalDueColumn.Ordinal) = DateTimePicker1.Value.Date
-                ProductSettingsTableAdapter1.Update(ProductSettingsDAtaTable1)
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdModelColumn.Ordinal) = ModelnameCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdSrNoColumn.Ordinal) = SrNoTBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdLocationColumn.Ordinal) = LocationTBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdTagColumn.Ordinal) = TagCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdComPortColumn.Ordinal) = SelectComPortCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdBaudrateColumn.Ordinal) = SetBaudrateCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdParityColumn.Ordinal) = SetParityCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdDataBitsColumn.Ordinal) = SetDatabitsCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdStopBitsColumn.Ordinal) = SetStopbitsCBox.Text
+                ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdCalDueColumn.Ordinal) = DateTimePicker1.Value.Date
+                ProductSettingsTableAdapter1.Update(ProductSettingsDataTable1)
                 EventsTrailTableAdapter1.Insert("Instrument details updated", Now(), OperatorName, "")
             End If
             LoadDataBase()
@@ -173,32 +173,32 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TagCBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TagCBox.SelectedIndexChanged
-        Dim ProductSettingsDAtaTable1 As New DataSet1.ProductSettingsDataTable
+        Dim ProductSettingsDataTable1 As New DataSet1.ProductSettingsDataTable
         Dim i As Int16
 
         IdleTimer.Enabled = False
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
-        ProductSettingsTableAdapter1.Fill(ProductSettingsDAtaTable1)
-        DataGridView3.DataSource = ProductSettingsDAtaTable1
-        For i = 0 To ProductSettingsDAtaTable1.Rows.Count - 1
-            If TagCBox.Text = ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdTagColumn.Ordinal) Then Exit For
+        ProductSettingsTableAdapter1.Fill(ProductSettingsDataTable1)
+        DataGridView3.DataSource = ProductSettingsDataTable1
+        For i = 0 To ProductSettingsDataTable1.Rows.Count - 1
+            If TagCBox.Text = ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdTagColumn.Ordinal) Then Exit For
         Next
         ' The fields are loaded only when the tag matched. An unknown tag leaves the previous
         ' values on screen.
-        If i < ProductSettingsDAtaTable1.Rows.Count Then
-            ModelnameCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdModelColumn.Ordinal))
-            SrNoTBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdSrNoColumn.Ordinal))
-            LocationTBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdLocationColumn.Ordinal))
-            TagCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdTagColumn.Ordinal))
-            SelectComPortCBox.Text = (FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdComPortColumn.Ordinal)))
-            SetBaudrateCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdBaudrateColumn.Ordinal))
-            SetParityCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdParityColumn.Ordinal))
-            SetDatabitsCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdDataBitsColumn.Ordinal))
-            SetStopbitsCBox.Text = FixNull(ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdStopBitsColumn.Ordinal))
+        If i < ProductSettingsDataTable1.Rows.Count Then
+            ModelnameCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdModelColumn.Ordinal))
+            SrNoTBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdSrNoColumn.Ordinal))
+            LocationTBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdLocationColumn.Ordinal))
+            TagCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdTagColumn.Ordinal))
+            SelectComPortCBox.Text = (FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdComPortColumn.Ordinal)))
+            SetBaudrateCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdBaudrateColumn.Ordinal))
+            SetParityCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdParityColumn.Ordinal))
+            SetDatabitsCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdDataBitsColumn.Ordinal))
+            SetStopbitsCBox.Text = FixNull(ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdStopBitsColumn.Ordinal))
             ' The due date is not passed through FixNull. A stored null would fail this
             ' assignment, so every row needs a date.
-            DateTimePicker1.Value = ProductSettingsDAtaTable1(i)(ProductSettingsDAtaTable1.ProdCalDueColumn.Ordinal)
+            DateTimePicker1.Value = ProductSettingsDataTable1(i)(ProductSettingsDataTable1.ProdCalDueColumn.Ordinal)
         End If
 
     End Sub

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub LoginBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginBtn.Click
-        Dim Temp As Integer
+        Dim index As Integer
         Dim UserInfo As New DataSet1.UserInfoDataTable
         iLogOffTime = 2
 
@@ -26,17 +26,17 @@ Partial Public Class Form1
             AutoLogoutTimeTBox.Text = ""
 
 
-            For Temp = 0 To UserInfo.Rows.Count - 1
-                If UserInfo.Rows(Temp).Item(UserInfo.UsrNameColumn.Ordinal) = UsernameEntry.Text Then
-                    If UserInfo.Rows(Temp).Item(UserInfo.UsrPasswordColumn.Ordinal) = PasswordEntry.Text Then
-                        SelectedUser = Temp
-                        OperatorName = UserInfo.Item(Temp).Item(UserInfo.UsrNameColumn.Ordinal)
-                        OperatorFullName = UserInfo.Item(Temp).Item(UserInfo.UserFullNameColumn.Ordinal)
-                        OperatorLocation = UserInfo.Item(Temp).Item(UserInfo.UserLocationColumn.Ordinal)
-                        iLogOffTime = Val(UserInfo.Item(Temp).Item(UserInfo.UserLogoutTimeColumn.Ordinal))
-                        If Not IsDBNull(UserInfo.Item(Temp).Item(UserInfo.UsrPasswordChangeColumn.Ordinal)) Then
-                            If UserInfo.Item(Temp).Item(UserInfo.UserChangePasswordColumn.Ordinal) = False Then
-                                If Val(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) > 0 AndAlso (DateDiff(DateInterval.Hour, UserInfo.Item(Temp).Item(UserInfo.UsrPasswordChangeColumn.Ordinal), (Now))) > (Val(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) * 24) Then
+            For index = 0 To UserInfo.Rows.Count - 1
+                If UserInfo.Rows(index).Item(UserInfo.UsrNameColumn.Ordinal) = UsernameEntry.Text Then
+                    If UserInfo.Rows(index).Item(UserInfo.UsrPasswordColumn.Ordinal) = PasswordEntry.Text Then
+                        SelectedUser = index
+                        OperatorName = UserInfo.Item(index).Item(UserInfo.UsrNameColumn.Ordinal)
+                        OperatorFullName = UserInfo.Item(index).Item(UserInfo.UserFullNameColumn.Ordinal)
+                        OperatorLocation = UserInfo.Item(index).Item(UserInfo.UserLocationColumn.Ordinal)
+                        iLogOffTime = Val(UserInfo.Item(index).Item(UserInfo.UserLogoutTimeColumn.Ordinal))
+                        If Not IsDBNull(UserInfo.Item(index).Item(UserInfo.UsrPasswordChangeColumn.Ordinal)) Then
+                            If UserInfo.Item(index).Item(UserInfo.UserChangePasswordColumn.Ordinal) = False Then
+                                If Val(UserInfo.Item(index).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) > 0 AndAlso (DateDiff(DateInterval.Hour, UserInfo.Item(index).Item(UserInfo.UsrPasswordChangeColumn.Ordinal), (Now))) > (Val(UserInfo.Item(index).Item(UserInfo.UserPasswordExpiryColumn.Ordinal)) * 24) Then
                                     EventsTrailTableAdapter1.Insert("Expired password error", Now(), UsernameEntry.Text, "")
                                     dialog.Label1.BackColor = Color.Transparent
                                     dialog.OKBtn.Enabled = False
@@ -49,7 +49,7 @@ Partial Public Class Form1
                                 End If
                             End If
 
-                            If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                            If UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
                                 EventsTrailTableAdapter1.Insert("Expired password error", Now(), UsernameEntry.Text, "")
                                 dialog.Label1.BackColor = Color.Transparent
                                 dialog.OKBtn.Enabled = False
@@ -73,9 +73,9 @@ Partial Public Class Form1
                             Exit Sub
                         End If
 
-                        UserInfo.Rows(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = 0
+                        UserInfo.Rows(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = 0
                         StatusStrip1.Visible = True
-                        If UserInfo.Rows(Temp).Item(UserInfo.UsrAdminColumn.Ordinal) = True Then
+                        If UserInfo.Rows(index).Item(UserInfo.UsrAdminColumn.Ordinal) = True Then
 
                             OpenUser()
                             dialog.Label1.BackColor = Color.Transparent
@@ -84,7 +84,7 @@ Partial Public Class Form1
                             dialog.ShowDialog()
                             StatusUsername.Text = "Administrator : " + OperatorName
                             EventsTrailTableAdapter1.Insert("Logged as Administrator", Now(), UsernameEntry.Text, "")
-                        ElseIf UserInfo.Rows(Temp).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
+                        ElseIf UserInfo.Rows(index).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
                             BlockUser()
 
                             dialog.Label1.BackColor = Color.Transparent
@@ -95,7 +95,7 @@ Partial Public Class Form1
                             StatusUsername.Text = "Reviewer : " + OperatorName
                             EventsTrailTableAdapter1.Insert("Logged as Reviewer", Now(), UsernameEntry.Text, "")
 
-                        ElseIf UserInfo.Rows(Temp).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
+                        ElseIf UserInfo.Rows(index).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
                             BlockUser()
 
                             dialog.Label1.BackColor = Color.Transparent
@@ -159,9 +159,9 @@ Partial Public Class Form1
                             Application.DoEvents()
                         Loop
 
-                        If UserInfo.Item(Temp).Item(UserInfo.UserChangePasswordColumn.Ordinal) = False Then
+                        If UserInfo.Item(index).Item(UserInfo.UserChangePasswordColumn.Ordinal) = False Then
 
-                            If UserInfo.Rows(Temp).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
+                            If UserInfo.Rows(index).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
                                 Tab1.Controls.Add(MeasurementPage)
                                 FlowLayoutPanel1.Controls.Add(MeasurementBtn)
                                 MeasurementBtn.ImageIndex = 1
@@ -169,12 +169,12 @@ Partial Public Class Form1
 
                             End If
 
-                            If UserInfo.Rows(Temp).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
+                            If UserInfo.Rows(index).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
 
                                 '---- Enable audit management page ----'
                                 Tab1.Controls.Add(ReviewPage)
                                 FlowLayoutPanel1.Controls.Add(SearchBtn)
-                                If UserInfo.Rows(Temp).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
+                                If UserInfo.Rows(index).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Then
                                     SearchBtn.ImageIndex = 9
                                 Else
                                     SearchBtn.ImageIndex = 2
@@ -187,13 +187,13 @@ Partial Public Class Form1
                                 AuditBtn.ImageIndex = 12
 
                             End If
-                            If UserInfo.Rows(Temp).Item(UserInfo.UsrAdminColumn.Ordinal) = True Then
+                            If UserInfo.Rows(index).Item(UserInfo.UsrAdminColumn.Ordinal) = True Then
 
                                 '---- Enable user management page ----'
                                 Tab1.Controls.Add(UserPage)
 
                                 FlowLayoutPanel1.Controls.Add(UserBtn)
-                                If UserInfo.Rows(Temp).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Or UserInfo.Rows(Temp).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
+                                If UserInfo.Rows(index).Item(UserInfo.UsrOperatorColumn.Ordinal) = True Or UserInfo.Rows(index).Item(UserInfo.UsrReviewerColumn.Ordinal) = True Then
                                     UserBtn.ImageIndex = 11
                                 Else
                                     UserBtn.ImageIndex = 4
@@ -228,12 +228,12 @@ Partial Public Class Form1
                         UsernameEntry.Text = ""
                         PasswordEntry.Text = ""
 
-                        FullNameEntry.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserFullNameColumn.Ordinal))
-                        LocationEntry.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserLocationColumn.Ordinal))
-                        PasswordResetHintTBox.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserHintColumn.Ordinal))
-                        PassRenewalTimeTBox.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserPasswordExpiryColumn.Ordinal))
-                        MinPassLengthTBox.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserMinimumCharColumn.Ordinal))
-                        AutoLogoutTimeTBox.Text = FixNull(UserInfo.Item(Temp).Item(UserInfo.UserLogoutTimeColumn.Ordinal))
+                        FullNameEntry.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserFullNameColumn.Ordinal))
+                        LocationEntry.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserLocationColumn.Ordinal))
+                        PasswordResetHintTBox.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserHintColumn.Ordinal))
+                        PassRenewalTimeTBox.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserPasswordExpiryColumn.Ordinal))
+                        MinPassLengthTBox.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserMinimumCharColumn.Ordinal))
+                        AutoLogoutTimeTBox.Text = FixNull(UserInfo.Item(index).Item(UserInfo.UserLogoutTimeColumn.Ordinal))
 
                         UserInfoTableAdapter1.Update(UserInfo)
                         DataGridView1.Rows.Clear()
@@ -247,25 +247,25 @@ Partial Public Class Form1
                     Else
 
                         If ForgotPasswordBtn.Checked = True Then
-                            If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) <= 5 AndAlso InputBox("Answer the following -" & ControlChars.NewLine & UserInfo.Item(Temp).Item(UserInfo.UserHintColumn.Ordinal), "Reset forgotten password") = UserInfo.Item(Temp).Item(UserInfo.UserAnswerColumn.Ordinal) Then
+                            If UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) <= 5 AndAlso InputBox("Answer the following -" & ControlChars.NewLine & UserInfo.Item(index).Item(UserInfo.UserHintColumn.Ordinal), "Reset forgotten password") = UserInfo.Item(index).Item(UserInfo.UserAnswerColumn.Ordinal) Then
                                 Dim ResetPassword As String = NewResetPassword()
-                                UserInfo.Item(Temp).Item(UserInfo.UsrPasswordColumn.Ordinal) = ResetPassword
+                                UserInfo.Item(index).Item(UserInfo.UsrPasswordColumn.Ordinal) = ResetPassword
                                 dialog.Label1.BackColor = Color.Transparent
                                 dialog.OKBtn.Enabled = False
                                 dialog.Label1.Text = "Password for " + UsernameEntry.Text + " reset to " + ResetPassword + ". Change it immediately"
                                 dialog.ShowDialog()
 
                                 EventsTrailTableAdapter1.Insert("Password reset", Now(), UsernameEntry.Text, "")
-                                UserInfo(Temp).Item(UserInfo.UserChangePasswordColumn.Ordinal) = True
-                                UserInfoTableAdapter1.Update(UserInfo.Rows(Temp))
+                                UserInfo(index).Item(UserInfo.UserChangePasswordColumn.Ordinal) = True
+                                UserInfoTableAdapter1.Update(UserInfo.Rows(index))
                                 ForgotPasswordBtn.Checked = False
                                 Exit Sub
 
                             Else
                                 ForgotPasswordBtn.Checked = False
-                                UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
-                                UserInfoTableAdapter1.Update(UserInfo.Rows(Temp))
-                                If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                                UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
+                                UserInfoTableAdapter1.Update(UserInfo.Rows(index))
+                                If UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
                                     EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                     UsernameEntry.Text = ""
                                     UsernameEntry.Enabled = False
@@ -287,9 +287,9 @@ Partial Public Class Form1
                             End If
                         Else
                             ForgotPasswordBtn.Checked = False
-                            UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
-                            UserInfoTableAdapter1.Update(UserInfo.Rows(Temp))
-                            If UserInfo.Item(Temp).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
+                            UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) = UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) + 1
+                            UserInfoTableAdapter1.Update(UserInfo.Rows(index))
+                            If UserInfo.Item(index).Item(UserInfo.UsrFailedlAtemptsColumn.Ordinal) > 5 Then
                                 EventsTrailTableAdapter1.Insert("Too many unsuccessful attempts", Now(), UsernameEntry.Text, "")
                                 UsernameEntry.Text = ""
                                 UsernameEntry.Enabled = False

@@ -31,7 +31,7 @@ Partial Class Form1
     Friend WithEvents ReadingTemp As System.Windows.Forms.Label
     Friend WithEvents ReadingTime As System.Windows.Forms.Label
     Friend WithEvents ReadingDate As System.Windows.Forms.Label
-    Friend WithEvents ReadingDateLable As System.Windows.Forms.Label
+    Friend WithEvents ReadingDateLabel As System.Windows.Forms.Label
     Friend WithEvents ReadingTimeLabel As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents UnitSelectUser As System.Windows.Forms.RadioButton

@@ -253,7 +253,7 @@ Partial Public Class Form1
         SpecialTooltip.IsBalloon = True
         Me.DataTableAdapter1.Fill(Me.DataSet1.Data)
 
-        Dim iCentIndex As Short
+        Dim iPortIndex As Short
         Dim i As Short
 
         Dim dtProductSettings As New DataSet1.ProductSettingsDataTable()
@@ -358,8 +358,8 @@ Partial Public Class Form1
             ' detected.
             SelectComPortCBox.Items.Add("COM1")
 
-            For iCentIndex = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-                SelectComPortCBox.Items.Add(My.Computer.Ports.SerialPortNames(iCentIndex))
+            For iPortIndex = 0 To My.Computer.Ports.SerialPortNames.Count - 1
+                SelectComPortCBox.Items.Add(My.Computer.Ports.SerialPortNames(iPortIndex))
             Next
 
             ' The idle logoff is 2 minutes until other settings apply.
@@ -471,14 +471,14 @@ Partial Public Class Form1
 #End Region
 
 #Region "  Exit Application "
-    Private Sub XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainMinBtn.Click
+    Private Sub MainMinBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainMinBtn.Click
         IdleTimer.Enabled = False
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub MainMinBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RestoreMaximized(ByVal sender As System.Object, ByVal e As System.EventArgs)
         IdleTimer.Enabled = False
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
@@ -486,7 +486,7 @@ Partial Public Class Form1
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MaxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCloseBtn.Click
+    Private Sub MainCloseBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainCloseBtn.Click
         ' Logged before Close so the shutdown event is recorded while the adapter is still
         ' available.
         EventsTrailTableAdapter1.Insert("Application shutdown", Now, OperatorName, "")

@@ -5,15 +5,15 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeMeasurementReviewLayout()
         Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.ReadingDateLable.Size = New System.Drawing.Size(164, 20)
-        Me.ReadingDateLable.TabIndex = 11
-        Me.ReadingDateLable.Text = "Date"
-        Me.ReadingDateLable.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SpecialTooltip.SetToolTip(Me.ReadingDateLable, "Date of the measurement")
+        Me.ReadingDateLabel.Size = New System.Drawing.Size(164, 20)
+        Me.ReadingDateLabel.TabIndex = 11
+        Me.ReadingDateLabel.Text = "Date"
+        Me.ReadingDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SpecialTooltip.SetToolTip(Me.ReadingDateLabel, "Date of the measurement")
         '
         'ReadingTempLabel
         '

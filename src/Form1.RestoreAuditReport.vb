@@ -20,8 +20,8 @@ Partial Public Class Form1
             IdleTimer.Interval = iLogOffTime * 60000
             IdleTimer.Enabled = True
 
-            ' Only files directly in the folder named by RestorePathBtn are scanned.
-            For Each sFile In My.Computer.FileSystem.GetFiles(RestorePathBtn.Text)
+            ' Only files directly in the folder named by RestorePathTBox are scanned.
+            For Each sFile In My.Computer.FileSystem.GetFiles(RestorePathTBox.Text)
 
                 If My.Computer.FileSystem.GetFileInfo(sFile).Extension = ".bak" Then
                     ' Candidates must end in ".bak" and start with "Data " (5 characters, any
@@ -152,11 +152,11 @@ Partial Public Class Form1
 
         Dim LineHeight As Integer
         Dim yLine As Single
-        Dim xLine As Integer
+        Dim TableTop As Integer
         Dim ColCnt As Integer
         Dim ColIdx As Integer
         Dim Col As Integer
-        Dim iHeight As Integer
+        Dim RowIdx As Integer
         Dim RowHt As Integer
         Dim TextWidth As Int32
         Dim PrntImage As Image
@@ -218,7 +218,7 @@ Partial Public Class Form1
         TextFormat.Alignment = StringAlignment.Center
 
         ' Remembers the top of the table for the vertical side borders drawn after the rows.
-        xLine = CInt(yLine)
+        TableTop = CInt(yLine)
 
         RowHt = LineHeight
 
@@ -257,8 +257,8 @@ Partial Public Class Form1
         e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), yLine, CSng(e.MarginBounds.Right), yLine)
 
         ' Resumes at AuditIndex. Unselected rows are skipped but still advance the index.
-        For iHeight = AuditIndex To DataGridView5.Rows.Count - 1
-            If DataGridView5.Rows(iHeight).Selected Then
+        For RowIdx = AuditIndex To DataGridView5.Rows.Count - 1
+            If DataGridView5.Rows(RowIdx).Selected Then
                 Col = 0
                 ' Each data row starts at one line and grows to two if any cell overflows its
                 ' column.
@@ -267,15 +267,15 @@ Partial Public Class Form1
                 For ColIdx = 0 To DataGridView5.Columns.Count - 1
                     If DataGridView5.Columns(ColIdx).Visible = True Then
                         If DataGridView5.Columns(ColIdx).HeaderText = "Date Time" Then
-                            TextWidth = e.Graphics.MeasureString(Format(DataGridView5.Item(ColIdx, iHeight).Value, "dd MMM yyyy HH:mm:ss"), Font).Width
+                            TextWidth = e.Graphics.MeasureString(Format(DataGridView5.Item(ColIdx, RowIdx).Value, "dd MMM yyyy HH:mm:ss"), Font).Width
                             If e.MarginBounds.Width / ColCnt < TextWidth Then RowHt = LineHeight * 2
 
-                            e.Graphics.DrawString(Format(DataGridView5.Item(ColIdx, iHeight).Value, "dd MMM yyyy HH:mm:ss"), Font, Brushes.Black, New Rectangle(CInt(e.MarginBounds.Left + (Col * e.MarginBounds.Width) / ColCnt), CInt(yLine), CInt(e.MarginBounds.Width / ColCnt), RowHt), TextFormat)
+                            e.Graphics.DrawString(Format(DataGridView5.Item(ColIdx, RowIdx).Value, "dd MMM yyyy HH:mm:ss"), Font, Brushes.Black, New Rectangle(CInt(e.MarginBounds.Left + (Col * e.MarginBounds.Width) / ColCnt), CInt(yLine), CInt(e.MarginBounds.Width / ColCnt), RowHt), TextFormat)
                         Else
-                            TextWidth = e.Graphics.MeasureString(FixNull(DataGridView5.Item(ColIdx, iHeight).Value), Font).Width
+                            TextWidth = e.Graphics.MeasureString(FixNull(DataGridView5.Item(ColIdx, RowIdx).Value), Font).Width
                             If e.MarginBounds.Width / ColCnt < TextWidth Then RowHt = LineHeight * 2
 
-                            e.Graphics.DrawString(FixNull(DataGridView5.Item(ColIdx, iHeight).Value), Font, Brushes.Black, New Rectangle(CInt(e.MarginBounds.Left + (Col * e.MarginBounds.Width) / ColCnt), CInt(yLine), CInt(e.MarginBounds.Width / ColCnt), RowHt), TextFormat)
+                            e.Graphics.DrawString(FixNull(DataGridView5.Item(ColIdx, RowIdx).Value), Font, Brushes.Black, New Rectangle(CInt(e.MarginBounds.Left + (Col * e.MarginBounds.Width) / ColCnt), CInt(yLine), CInt(e.MarginBounds.Width / ColCnt), RowHt), TextFormat)
                         End If
                         Col = Col + 1
 
@@ -299,10 +299,10 @@ Partial Public Class Form1
             ' Counts every row visited, selected or not, so the next page never revisits it.
             AuditIndex = AuditIndex + 1
 
-        Next iHeight
+        Next RowIdx
         ' The side borders run from the header rule down to the last row line.
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), xLine, CSng(e.MarginBounds.Left), yLine)
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Right), xLine, CSng(e.MarginBounds.Right), yLine)
+        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), TableTop, CSng(e.MarginBounds.Left), yLine)
+        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Right), TableTop, CSng(e.MarginBounds.Right), yLine)
         ' Rows stop five lines above the bottom and add at most two. This is reached only when the
         ' header plus the first row already overrun a short page, and the job is then cancelled.
         If yLine > (e.MarginBounds.Bottom - (LineHeight * 2)) Then

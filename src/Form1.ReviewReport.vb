@@ -161,13 +161,13 @@ Partial Public Class Form1
         Dim fontHT As Font
         Dim LineHeight As Integer
         Dim ColCount As Integer
-        Dim ColAdd, RowAdd As Integer
+        Dim RowHeight, TableTop As Integer
         Dim PgOrigin As Single
         Dim PgWidth As Single
         Dim PgHeight As Single
         Dim LogoImage As Image
         Dim PgTop As Single
-        Dim RowCount, ColIndex, iCounter As Integer
+        Dim RowIndex, ColIndex, iCounter As Integer
         Dim CellWidth As Integer
 
         PgWidth = e.PageBounds.Width
@@ -247,10 +247,10 @@ Partial Public Class Form1
         ColIndex = 0
         fontHT = New Font("Book Antiqua", 10, FontStyle.Bold)
         e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, PgTop, e.MarginBounds.Right, PgTop)
-        ColAdd = LineHeight
-        ' RowAdd keeps the top of the table so the side borders can be drawn once all rows are
+        RowHeight = LineHeight
+        ' TableTop keeps the top of the table so the side borders can be drawn once all rows are
         ' known.
-        RowAdd = CInt(PgTop)
+        TableTop = CInt(PgTop)
         sf.Alignment = StringAlignment.Center
         For iCounter = 0 To Me.DataGridView4.Columns.Count - 1
             If Me.DataGridView4.Columns(iCounter).Visible = True Then
@@ -259,20 +259,20 @@ Partial Public Class Form1
 
 
                 ' A header wider than its slot makes the whole header row two lines tall so the
-                ' text can wrap. Once doubled, ColAdd stays doubled for every header cell.
+                ' text can wrap. Once doubled, RowHeight stays doubled for every header cell.
                 If (e.MarginBounds.Width / ColCount) < CellWidth Then
-                    ColAdd = LineHeight * 2
+                    RowHeight = LineHeight * 2
                 End If
 
 
                 If Me.DataGridView4.Columns(iCounter).HeaderText = "Date Time" Then
 
 
-                    e.Graphics.DrawString(Me.DataGridView4.Columns(iCounter).HeaderText, fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width * 2 / ColCount, ColAdd), sf)
+                    e.Graphics.DrawString(Me.DataGridView4.Columns(iCounter).HeaderText, fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width * 2 / ColCount, RowHeight), sf)
 
                     ColIndex = ColIndex + 1
                 Else
-                    e.Graphics.DrawString(FixNull(Me.DataGridView4.Columns(iCounter).HeaderText), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width / ColCount, ColAdd), sf)
+                    e.Graphics.DrawString(FixNull(Me.DataGridView4.Columns(iCounter).HeaderText), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width / ColCount, RowHeight), sf)
                 End If
 
 
@@ -281,7 +281,7 @@ Partial Public Class Form1
 
 
         Next
-        PgTop = PgTop + ColAdd
+        PgTop = PgTop + RowHeight
 
         e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, PgTop, e.MarginBounds.Right, PgTop)
 
@@ -292,13 +292,13 @@ Partial Public Class Form1
 
         ' ReviewIndex advances for every row examined, selected or not, so it always marks the row
         ' where the next page resumes. Rows skipped as unselected are never revisited.
-        For RowCount = ReviewIndex To (Me.DataGridView4.Rows.Count - 1)
-            If Me.DataGridView4.Rows(RowCount).Selected = True Then
+        For RowIndex = ReviewIndex To (Me.DataGridView4.Rows.Count - 1)
+            If Me.DataGridView4.Rows(RowIndex).Selected = True Then
 
                 ColIndex = 0
-                ' ColAdd is the height of the current row, shared by all its cells. Any one cell
+                ' RowHeight is the height of the current row, shared by all its cells. Any one cell
                 ' wider than its slot makes the whole row double height.
-                ColAdd = LineHeight
+                RowHeight = LineHeight
 
                 For iCounter = 0 To Me.DataGridView4.Columns.Count - 1
 
@@ -306,27 +306,27 @@ Partial Public Class Form1
 
                         ' The Date Time cell spans two slots, so ColIndex moves on twice for it.
                         If Me.DataGridView4.Columns(iCounter).HeaderText = "Date Time" Then
-                            Dim size2 = e.Graphics.MeasureString(Format(DataGridView4.Item(iCounter, RowCount).Value, "dd/MM/yyyy, HH:mm:ss"), fontHT)
+                            Dim size2 = e.Graphics.MeasureString(Format(DataGridView4.Item(iCounter, RowIndex).Value, "dd/MM/yyyy, HH:mm:ss"), fontHT)
                             CellWidth = size2.Width
 
 
                             If (e.MarginBounds.Width / ColCount) < CellWidth Then
-                                ColAdd = LineHeight * 2
+                                RowHeight = LineHeight * 2
                             End If
 
-                            e.Graphics.DrawString(Format(DataGridView4.Item(iCounter, RowCount).Value, "dd MMM yyyy HH:mm:ss"), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width * 2 / ColCount, ColAdd), sf)
+                            e.Graphics.DrawString(Format(DataGridView4.Item(iCounter, RowIndex).Value, "dd MMM yyyy HH:mm:ss"), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width * 2 / ColCount, RowHeight), sf)
 
 
                             ColIndex = ColIndex + 1
                         Else
-                            Dim size2 = e.Graphics.MeasureString(FixNull(DataGridView4.Item(iCounter, RowCount).Value), fontHT)
+                            Dim size2 = e.Graphics.MeasureString(FixNull(DataGridView4.Item(iCounter, RowIndex).Value), fontHT)
                             CellWidth = size2.Width
 
 
                             If (e.MarginBounds.Width / ColCount) < CellWidth Then
-                                ColAdd = LineHeight * 2
+                                RowHeight = LineHeight * 2
                             End If
-                            e.Graphics.DrawString(FixNull(DataGridView4.Item(iCounter, RowCount).Value), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width / ColCount, ColAdd), sf)
+                            e.Graphics.DrawString(FixNull(DataGridView4.Item(iCounter, RowIndex).Value), fontHT, Brushes.Black, New Rectangle(e.MarginBounds.Left + (ColIndex * e.MarginBounds.Width / ColCount), CInt(PgTop), e.MarginBounds.Width / ColCount, RowHeight), sf)
                         End If
 
 
@@ -335,7 +335,7 @@ Partial Public Class Form1
 
                 Next iCounter
 
-                PgTop = PgTop + ColAdd
+                PgTop = PgTop + RowHeight
 
 
                 e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, PgTop, e.MarginBounds.Right, PgTop)
@@ -353,7 +353,7 @@ Partial Public Class Form1
 
             ReviewIndex = ReviewIndex + 1
 
-        Next RowCount
+        Next RowIndex
 
 
         ' Rows have run into the space kept for the sign-off lines. The job is cancelled rather
@@ -369,8 +369,8 @@ Partial Public Class Form1
 
         ' The side borders run from the top table line down to the line under the last row on this
         ' page.
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, RowAdd, e.MarginBounds.Left, PgTop)
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, RowAdd, e.MarginBounds.Right, PgTop)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, TableTop, e.MarginBounds.Left, PgTop)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, TableTop, e.MarginBounds.Right, PgTop)
 
         ' The footer is placed from the page bottom, not after the rows.
         PgTop = e.MarginBounds.Bottom - (LineHeight * 2)

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' while HasMorePages is True.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim intLength As Integer
+        Dim LineHeight As Integer
         Dim YPos As Single
         Dim XPos As Single
         Dim datagridGV6 As DataGridViewRow
@@ -52,7 +52,7 @@ Partial Public Class Form1
             Prnfont = New Font("Book Antiqua", 18, FontStyle.Regular)
             ' The line step for every row comes from the 18 pt font, whatever font is being drawn.
             ' It is stored as an Integer, so its fraction is rounded away.
-            intLength = Prnfont.GetHeight(e.Graphics)
+            LineHeight = Prnfont.GetHeight(e.Graphics)
             YPos = TopMargin
             fmt.Alignment = StringAlignment.Near
 
@@ -79,9 +79,9 @@ Partial Public Class Form1
             e.Graphics.DrawImageUnscaled(PrnImage, New Point(e.MarginBounds.Right - PrnImage.Width, YPos - (PrnImage.Height / 2)))
             PrnImage.Dispose()
 
-            YPos += intLength
+            YPos += LineHeight
 
-            YPos += intLength
+            YPos += LineHeight
             e.Graphics.DrawString("RX Series Refractometer", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
 
 
@@ -90,13 +90,13 @@ Partial Public Class Form1
             fmt.Alignment = StringAlignment.Far
             e.Graphics.DrawString(Format(Now(), "dd MMM yyyy  HH:mm:ss"), Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
 
-            YPos += intLength
-            YPos += intLength
+            YPos += LineHeight
+            YPos += LineHeight
 
             fmt.Alignment = StringAlignment.Near
             Prnfont = New Font("Book Antiqua", 24, FontStyle.Bold)
             e.Graphics.DrawString("Measurement Details", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
-            YPos += intLength
+            YPos += LineHeight
 
 
             '**********************TEST NAME
@@ -107,64 +107,64 @@ Partial Public Class Form1
             ' Values start at the horizontal middle of the margin area, while labels stay at the
             ' left margin.
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(3).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
-            YPos += intLength
+            YPos += LineHeight
+            YPos += LineHeight
             '************************************
 
             '**********************SAMPLE NAME
             fmt.Alignment = StringAlignment.Near
             Prnfont = New Font("Book Antiqua", 16, FontStyle.Bold)
             e.Graphics.DrawString("Sample Reference", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             fmt.Alignment = StringAlignment.Near
             Prnfont = New Font("Book Antiqua", 14, FontStyle.Regular)
             e.Graphics.DrawString("Sample Name", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
 
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(0).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Batch No.", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
 
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(1).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Job Reference", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
 
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(2).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
-            YPos += intLength
+            YPos += LineHeight
+            YPos += LineHeight
             '************************************
 
             '*******REFRACTIVE INDEX
             Prnfont = New Font("Book Antiqua", 16, FontStyle.Bold)
             e.Graphics.DrawString("Measurement Data", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             Prnfont = New Font("Book Antiqua", 14, FontStyle.Regular)
             e.Graphics.DrawString("Refractive Index", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & Trim(DataGridView1.SelectedRows(PageIndex - 1).Cells(4).Value), Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
             '*************************************
 
             '*************************************
             '*********BRIX VALUE
             e.Graphics.DrawString("Brix Value", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & Trim(DataGridView1.SelectedRows(PageIndex - 1).Cells(5).Value), Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
             '************************************
 
             '**********CONCENTRATION
             e.Graphics.DrawString(DataGridView1.SelectedRows(PageIndex - 1).Cells(7).Value, Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & Trim(DataGridView1.SelectedRows(PageIndex - 1).Cells(6).Value), Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
             '**********************
 
             '**********SAMPLE TEMP
             e.Graphics.DrawString("Sample Temperature", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             ' Chr(176) is the degree sign.
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(8).Value & Chr(176) & "C", Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
             '**********************
 
             '***DATE
@@ -172,44 +172,44 @@ Partial Public Class Form1
             ' Cell 10 holds one date-time value. This row shows its date and the next row shows
             ' its time.
             e.Graphics.DrawString(": " & Format(DataGridView1.SelectedRows(PageIndex - 1).Cells(10).Value, "dd MMM yyyy"), Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
             '********
 
             '***TIME
             e.Graphics.DrawString("Time", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & Format(DataGridView1.SelectedRows(PageIndex - 1).Cells(10).Value, "HH:mm:ss"), Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
-            YPos += intLength
+            YPos += LineHeight
+            YPos += LineHeight
             '********
 
             Prnfont = New Font("Book Antiqua", 16, FontStyle.Bold)
             e.Graphics.DrawString("Instrument Details", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             Prnfont = New Font("Book Antiqua", 14, FontStyle.Regular)
             e.Graphics.DrawString("Instrument Tag/ID", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(11).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Instrument Model", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(12).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Instrument Sr. No.", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(13).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Instrument Location", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(14).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             e.Graphics.DrawString("Operator", Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
             e.Graphics.DrawString(": " & DataGridView1.SelectedRows(PageIndex - 1).Cells(9).Value, Prnfont, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width / 2), YPos, fmt)
-            YPos += intLength
+            YPos += LineHeight
 
             ' The body must end above the two footer lines. If it runs into them, the operator is
             ' told and e.Cancel stops the whole print job, not just this page.
-            If YPos > (e.MarginBounds.Bottom - (intLength * 2)) Then
+            If YPos > (e.MarginBounds.Bottom - (LineHeight * 2)) Then
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.OKBtn.Enabled = True
                 Dialog.Label1.Text = "Print page set is small or landscape. Please change .. ."
@@ -220,7 +220,7 @@ Partial Public Class Form1
             '*****************************************
 
             '*****PRINT OPERATOR
-            YPos = e.MarginBounds.Bottom - (intLength * 2)
+            YPos = e.MarginBounds.Bottom - (LineHeight * 2)
             fmt.Alignment = StringAlignment.Near
             Prnfont = New Font("Book Antiqua", 12, FontStyle.Regular)
             e.Graphics.DrawString("Report generated by : " & OperatorFullName, Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)
@@ -229,7 +229,7 @@ Partial Public Class Form1
             '*****************************
 
             '*****PRINT LOCATION
-            YPos = e.MarginBounds.Bottom - intLength
+            YPos = e.MarginBounds.Bottom - LineHeight
             fmt.Alignment = StringAlignment.Near
             Prnfont = New Font("Book Antiqua", 12, FontStyle.Regular)
             e.Graphics.DrawString("Location : " & OperatorLocation, Prnfont, Brushes.Black, New System.Drawing.Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, Prnfont.GetHeight(e.Graphics)), fmt)

@@ -8,7 +8,7 @@ Imports System.Drawing.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " All printdialog2 printdocument4 datagridview4 objects/code on printing reports "
+#Region " All PrintDialog1 PrintDocument4 DataGridView4 objects/code on printing reports "
     ''' <summary>
     ''' Draws one report page for the selected row at PageIndexReview, then decides whether another
     ''' page follows.

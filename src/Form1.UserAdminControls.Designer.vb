@@ -28,7 +28,7 @@ Partial Class Form1
     Friend WithEvents BrowseBakBtn As System.Windows.Forms.Button
     Friend WithEvents BackupBtn As System.Windows.Forms.Button
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents RestorePathBtn As System.Windows.Forms.TextBox
+    Friend WithEvents RestorePathTBox As System.Windows.Forms.TextBox
     Friend WithEvents RestoreBtn As System.Windows.Forms.Button
     Friend WithEvents BrowseResBtn As System.Windows.Forms.Button
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox

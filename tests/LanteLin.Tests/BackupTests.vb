@@ -60,7 +60,7 @@ Public Class BackupTests
             File.Copy(Path.Combine(program.Folder, "Data.mdb"), Path.Combine(folder, "Data 200101 1305PM.bak"))
             program.Query("UPDATE UserInfo SET UserFullName = 'Changed' WHERE UsrName = 'boss'")
 
-            program.Form.RestorePathBtn.Text = folder
+            program.Form.RestorePathTBox.Text = folder
             program.Click(program.Form.RestoreBtn)
             Assert.Contains("Backup restored successfully !!", program.Messages)
             Assert.Equal("Old", program.Query("SELECT UserFullName FROM UserInfo WHERE UsrName = 'boss'"))
@@ -71,7 +71,7 @@ Public Class BackupTests
     <Fact>
     Public Sub RestoreFromAFolderWithoutBackupsKeepsTheDatabase()
         Using program = LogInAsAdministrator()
-            program.Form.RestorePathBtn.Text = Directory.CreateDirectory(Path.Combine(program.Folder, "empty")).FullName
+            program.Form.RestorePathTBox.Text = Directory.CreateDirectory(Path.Combine(program.Folder, "empty")).FullName
             program.Click(program.Form.RestoreBtn)
             Assert.Contains("Restore utility failed !!", program.Messages)
             Assert.Equal(1L, program.Events("Data restore failed"))
