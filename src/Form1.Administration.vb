@@ -6,14 +6,12 @@ Partial Public Class Form1
 
 
         Dim RowNum As Int16
-        Dim ChkDup As Boolean
 
         Dim ProductSettingsTable As New DataSet1.ProductSettingsDataTable
         Dim ProductSettingsRow As DataSet1.ProductSettingsRow
         IdleTimer.Enabled = False
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
-        ChkDup = False
         ProductSettingsTableAdapter1.Fill(ProductSettingsTable)
         DataGridView3.DataSource = ProductSettingsTable
        
@@ -32,9 +30,7 @@ Partial Public Class Form1
             Dialog.Label1.Text = "Creating new instrument .. ."
             Dialog.ShowDialog()
 
-            ChkDup = True
             ProductSettingsRow = ProductSettingsTable.NewProductSettingsRow
-            RowNum = ProductSettingsTable.Rows.Count - 1
 
             If (Len(Trim(TagCBox.Text))) < 4 Then
                 Dialog.Label1.BackColor = Color.Transparent
@@ -126,12 +122,10 @@ AfterUpdate:
     Private Sub AddUserBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddUserBtn.Click
         Dim RowNum As Int16
         Dim UserInfoRow As DataSet1.UserInfoRow
-        Dim Init As Boolean
         Dim UserInfoTable As New DataSet1.UserInfoDataTable
         IdleTimer.Enabled = False
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
-        Init = False
 
         UserInfoTableAdapter1.Fill(UserInfoTable)
         DataGridView2.DataSource = UserInfoTable
@@ -149,8 +143,6 @@ AfterUpdate:
 
         If RowNum = UserInfoTable.Rows.Count Then
 
-            Init = True
-            RowNum = UserInfoTable.Rows.Count - 1
             If Len(Trim(UserNameCBox.Text)) < 4 Then
                 Dialog.Label1.BackColor = Color.Transparent
                 Dialog.OKBtn.Enabled = True

@@ -189,8 +189,6 @@ Partial Public Class Form1
         IdleTimer.Enabled = True
 
         DataTableAdapter1.Fill(my_table)
-        my_row = my_table.NewDataRow
-        recordno = 1
         For i = 1 To DataGridView4.Rows.Count
             If DataGridView4.Rows(i - 1).Selected = True Then
                 recordno = Val(DataGridView4.Item("DataGridViewTextBoxColumn0", i - 1).Value)
@@ -219,9 +217,6 @@ Partial Public Class Form1
         IdleTimer.Enabled = True
 
         DataTableAdapter1.Fill(my_table)
-        my_row = my_table.NewDataRow
-        recordno = 1
-        recordno = 2
         For i = 1 To DataGridView4.Rows.Count
             If DataGridView4.Rows(i - 1).Selected = True Then
                 recordno = Val(DataGridView4.Item("DataGridViewTextBoxColumn0", i - 1).Value)
@@ -272,9 +267,7 @@ Partial Public Class Form1
 
     Private Sub StatusStrip1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles StatusStrip1.Paint
         Dim myBrush As New SolidBrush(Color.Black)
-        Dim re As New Rectangle
-        re = e.ClipRectangle
-        re = New Rectangle(re.X - 4, re.Y - 4, Tab1.Width + 4, Tab1.Height + 4)
+        Dim re As New Rectangle(e.ClipRectangle.X - 4, e.ClipRectangle.Y - 4, Tab1.Width + 4, Tab1.Height + 4)
         e.Graphics.FillRectangle(myBrush, re)
         myBrush.Dispose()
 

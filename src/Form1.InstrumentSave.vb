@@ -8,7 +8,6 @@ Partial Public Class Form1
         Dim i As Int16
         Dim ProductSettingsDataTable1 As New DataSet1.ProductSettingsDataTable
         Dim ProductSettingsRow1 As DataSet1.ProductSettingsRow
-        Dim NewBlank As Boolean
 
         Try
             IdleTimer.Enabled = False
@@ -17,7 +16,6 @@ Partial Public Class Form1
             ' to be at least 1.
             IdleTimer.Interval = iLogOffTime * 60000
             IdleTimer.Enabled = True
-            NewBlank = False
             ' The table is refilled from the database on every save so the tag lookup sees rows
             ' saved elsewhere.
             ProductSettingsTableAdapter1.Fill(ProductSettingsDataTable1)
@@ -36,7 +34,6 @@ Partial Public Class Form1
                 Dialog.OKBtn.Enabled = False
                 Dialog.Label1.Text = "Creating new instrument .. ."
                 Dialog.Show()
-                NewBlank = True
                 ProductSettingsRow1 = ProductSettingsDataTable1.NewProductSettingsRow
                 ' New instruments need a tag and model of at least 4 characters after trimming.
                 ' Serial number and location are checked untrimmed, so 4 spaces pass.

@@ -16,7 +16,6 @@ Partial Public Class Form1
         Dim UserData As New DataSet1.UserInfoDataTable
         Dim MyMeasDT As New DataSet1.DataDataTable
         Dim index As Integer
-        Dim length As Integer
         Try
             ' Lists are cleared before refilling, so a reload does not duplicate entries.
             SelectInstrument.Items.Clear()
@@ -96,8 +95,8 @@ Partial Public Class Form1
             SelectComPortCBox.Items.Clear()  'Clearing list
             ' Ports are read once per load, so a port plugged in later shows only after the next
             ' reload.
-            For length = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-                SelectComPortCBox.Items.Add(My.Computer.Ports.SerialPortNames(length))
+            For index = 0 To My.Computer.Ports.SerialPortNames.Count - 1
+                SelectComPortCBox.Items.Add(My.Computer.Ports.SerialPortNames(index))
             Next
 
             'Starting up with blank entry of select instrument, test mode combo's if no row exists

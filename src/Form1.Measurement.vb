@@ -12,7 +12,7 @@ Partial Public Class Form1
             ' Mono never raises SerialPort.DataReceived, so a line waiting at the port is handed on here.
             If SDev.IsOpen AndAlso SDev.BytesToRead > 0 Then SDev_DataReceived(SDev, Nothing)
             If Tab1.Contains(MeasurementPage) _
-            AndAlso Tab1.SelectedTab.Name = "MeasurementPage" _
+            AndAlso Tab1.SelectedTab.Name = MeasurementPage.Name _
             AndAlso RawDataReceived = True Then
                 ' Cleared first so a tick handles each received block once. Nothing is parsed
                 ' unless the measurement tab is present and on top.
@@ -52,10 +52,6 @@ Partial Public Class Form1
 
                 iStartIndex = iEndIndex + 1
                 iEndIndex = InStr(iStartIndex, RawDataRead, ",", CompareMethod.Text)
-                If iEndIndex = iStartIndex + 4 Then
-
-                End If
-
                 iStartIndex = iEndIndex + 1
                 If bErrFound = False Then
                     ' Walks the line in fixed order, each value sitting between an "=" and the
@@ -121,8 +117,6 @@ Partial Public Class Form1
                 ' Written before the grid row and audit entry, so a failed insert adds neither.
                 ' Every new reading starts as "Not Accepted".
                 DataTableAdapter1.Insert(FixNull(TestName), FixNull(OperatorName), FixNull(InstrumentModel), FixNull(InstrumentSrNo), FixNull(InstrumentLocation), FixNull(BatchNo), ReadingDT, FixNull(JobRef), FixNull(InstrumentTag), FixNull(ReadingBrix), FixNull(ReadingnD), FixNull(SampleName), FixNull(SelectedScale), FixNull(TempValue), FixNull(UserScaleName), FixNull(ReadingUserScale), "Not Accepted")
-
-                Dim dtRawData As New DataSet1.DataDataTable()
 
                 DataGridView1.Rows.Add(SampleName, BatchNo, JobRef, TestName, ReadingnD, ReadingBrix, ReadingUserScale, UserScaleName, TempValue, OperatorName, ReadingDT, InstrumentTag, InstrumentModel, InstrumentSrNo, InstrumentLocation)
                 EventsTrailTableAdapter1.Insert("Instrument data received", Now, OperatorName, "")

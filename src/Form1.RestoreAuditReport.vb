@@ -141,13 +141,7 @@ Partial Public Class Form1
 
         ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
         Dim TextFormat As New System.Drawing.StringFormat(StringFormatFlags.NoClip)
-        Dim nRectangle As Rectangle = e.PageBounds
-        Dim PageHeight As Single = nRectangle.Height
-        Dim PageWidth As Single = nRectangle.Width
-
-        nRectangle = e.MarginBounds
-        Dim LeftMargin As Single = nRectangle.Left
-        nRectangle = e.MarginBounds
+        Dim nRectangle As Rectangle = e.MarginBounds
         Dim TopMargin As Single = nRectangle.Top
 
         Dim LineHeight As Integer
@@ -222,7 +216,7 @@ Partial Public Class Form1
 
         RowHt = LineHeight
 
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), yLine, e.MarginBounds.Right, yLine)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, yLine, e.MarginBounds.Right, yLine)
 
         Col = 0
 
@@ -254,7 +248,7 @@ Partial Public Class Form1
         Font = New Font("Book Antiqua", 12, FontStyle.Regular)
         TextFormat.Alignment = StringAlignment.Center
 
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), yLine, CSng(e.MarginBounds.Right), yLine)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, yLine, e.MarginBounds.Right, yLine)
 
         ' Resumes at AuditIndex. Unselected rows are skipped but still advance the index.
         For RowIdx = AuditIndex To DataGridView5.Rows.Count - 1
@@ -283,7 +277,7 @@ Partial Public Class Form1
                 Next
 
                 yLine = yLine + RowHt
-                e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), yLine, CSng(e.MarginBounds.Right), yLine)
+                e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, yLine, e.MarginBounds.Right, yLine)
 
                 ' If the next line is near the bottom of the margin rectangle then set AuditIndex to 
                 ' the next row to be printed and stop printing.
@@ -301,8 +295,8 @@ Partial Public Class Form1
 
         Next RowIdx
         ' The side borders run from the header rule down to the last row line.
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Left), TableTop, CSng(e.MarginBounds.Left), yLine)
-        e.Graphics.DrawLine(Pens.Black, CSng(e.MarginBounds.Right), TableTop, CSng(e.MarginBounds.Right), yLine)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, TableTop, e.MarginBounds.Left, yLine)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, TableTop, e.MarginBounds.Right, yLine)
         ' Rows stop five lines above the bottom and add at most two. This is reached only when the
         ' header plus the first row already overrun a short page, and the job is then cancelled.
         If yLine > (e.MarginBounds.Bottom - (LineHeight * 2)) Then

@@ -162,17 +162,11 @@ Partial Public Class Form1
         Dim LineHeight As Integer
         Dim ColCount As Integer
         Dim RowHeight, TableTop As Integer
-        Dim PgOrigin As Single
-        Dim PgWidth As Single
-        Dim PgHeight As Single
         Dim LogoImage As Image
         Dim PgTop As Single
         Dim RowIndex, ColIndex, iCounter As Integer
         Dim CellWidth As Integer
 
-        PgWidth = e.PageBounds.Width
-        PgHeight = e.PageBounds.Height
-        PgOrigin = e.MarginBounds.Left
         PgTop = e.MarginBounds.Top
 
         IdleTimer.Enabled = False
@@ -209,7 +203,6 @@ Partial Public Class Form1
         ' drawn in smaller fonts.
         LineHeight = CInt(fontHT.GetHeight(e.Graphics))
 
-        PgTop = PgTop
         sf.Alignment = StringAlignment.Near
 
         ' On Error Resume Next stays in effect for the rest of this handler. A missing logo file
@@ -254,8 +247,7 @@ Partial Public Class Form1
         sf.Alignment = StringAlignment.Center
         For iCounter = 0 To Me.DataGridView4.Columns.Count - 1
             If Me.DataGridView4.Columns(iCounter).Visible = True Then
-                Dim size2 = e.Graphics.MeasureString(Me.DataGridView4.Columns(iCounter).HeaderText, fontHT)
-                CellWidth = size2.Width
+                CellWidth = e.Graphics.MeasureString(Me.DataGridView4.Columns(iCounter).HeaderText, fontHT).Width
 
 
                 ' A header wider than its slot makes the whole header row two lines tall so the
@@ -306,8 +298,7 @@ Partial Public Class Form1
 
                         ' The Date Time cell spans two slots, so ColIndex moves on twice for it.
                         If Me.DataGridView4.Columns(iCounter).HeaderText = "Date Time" Then
-                            Dim size2 = e.Graphics.MeasureString(Format(DataGridView4.Item(iCounter, RowIndex).Value, "dd/MM/yyyy, HH:mm:ss"), fontHT)
-                            CellWidth = size2.Width
+                            CellWidth = e.Graphics.MeasureString(Format(DataGridView4.Item(iCounter, RowIndex).Value, "dd/MM/yyyy, HH:mm:ss"), fontHT).Width
 
 
                             If (e.MarginBounds.Width / ColCount) < CellWidth Then
@@ -319,8 +310,7 @@ Partial Public Class Form1
 
                             ColIndex = ColIndex + 1
                         Else
-                            Dim size2 = e.Graphics.MeasureString(FixNull(DataGridView4.Item(iCounter, RowIndex).Value), fontHT)
-                            CellWidth = size2.Width
+                            CellWidth = e.Graphics.MeasureString(FixNull(DataGridView4.Item(iCounter, RowIndex).Value), fontHT).Width
 
 
                             If (e.MarginBounds.Width / ColCount) < CellWidth Then
@@ -435,7 +425,6 @@ Partial Public Class Form1
     Private Sub DataGridView4_ColumnHeaderMouseDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView4.ColumnHeaderMouseDoubleClick
 
         Dim ColCounter As Int16
-        Dim RowCounter As Int16
         Dim ColVisible As Int16
 
         IdleTimer.Enabled = False
@@ -446,8 +435,8 @@ Partial Public Class Form1
 
             ColVisible = 0
 
-            For RowCounter = 0 To Me.DataGridView4.Columns.Count - 1
-                If DataGridView4.Columns(RowCounter).Visible = True Then
+            For ColCounter = 0 To Me.DataGridView4.Columns.Count - 1
+                If DataGridView4.Columns(ColCounter).Visible = True Then
                     ColVisible = ColVisible + 1
                 End If
 

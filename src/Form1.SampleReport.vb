@@ -17,13 +17,8 @@ Partial Public Class Form1
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim LineHeight As Integer
         Dim YPos As Single
-        Dim XPos As Single
-        Dim datagridGV6 As DataGridViewRow
         Dim Prnfont As Drawing.Font
-        Dim PaperHeight As Single
-        Dim PaperWidth As Single
         Dim TopMargin As Single
-        Dim LeftMargin As Single
 
         ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
         Dim fmt As New StringFormat(StringFormatFlags.NoClip)
@@ -31,9 +26,6 @@ Partial Public Class Form1
         Dim PrnImage As Image
 
         TopMargin = e.MarginBounds.Top
-        LeftMargin = e.MarginBounds.Left
-        PaperHeight = e.PageBounds.Height
-        PaperWidth = e.PageBounds.Width
 
         IdleTimer.Enabled = False
         ' Minutes to milliseconds, e.g. 5 becomes 300000. Disabling and re-enabling restarts the
@@ -46,8 +38,6 @@ Partial Public Class Form1
         If DataGridView1.SelectedRows.Count < 1 Then Exit Sub
 
         If DataGridView1.SelectedRows(PageIndex - 1).Selected = True Then
-
-            datagridGV6 = DataGridView1.SelectedRows(PageIndex - 1)
 
             Prnfont = New Font("Book Antiqua", 18, FontStyle.Regular)
             ' The line step for every row comes from the 18 pt font, whatever font is being drawn.

@@ -15,17 +15,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PrintDocument4_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
         Dim Spacing As Int32
-        Dim r As DataGridViewRow
         Dim printFont As Font
-        Dim X As Single, Y As Single
+        Dim Y As Single
         Dim Top As Single
 
         ' NoClip: Mono's printing leaves out text laid out in a rectangle unless it may pass the rectangle's edge.
         Dim sf As New StringFormat(StringFormatFlags.NoClip)
-        Dim PWidth As Single, PHeight As Single
-        PWidth = e.PageBounds.Width
-        PHeight = e.PageBounds.Height
-        X = e.MarginBounds.Left
         Top = e.MarginBounds.Top
 
         ' Now reset the LogOff logic
@@ -43,7 +38,6 @@ Partial Public Class Form1
         ' PageIndexReview must be between 1 and SelectedRows.Count when printing starts, because
         ' every cell read below indexes SelectedRows(PageIndexReview - 1).
         If DataGridView4.SelectedRows(PageIndexReview - 1).Selected = True Then
-            r = DataGridView4.SelectedRows(PageIndexReview - 1)
             printFont = New Font("Book Antiqua", 18, FontStyle.Regular)
             ' Spacing is taken once from the 18 pt font and used as the line pitch for the whole
             ' page, whatever size the current font is.
