@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Text.RegularExpressions
 
-''' <summary>Backup and restore of Data.mdb (jobs 1, 20 and 21).</summary>
+''' <summary>Backup and restore of Data.mdb.</summary>
 Public Class BackupTests
 
     Private Shared Function Backups(ByVal folder As String) As String()

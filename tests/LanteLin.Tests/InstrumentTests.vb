@@ -1,4 +1,4 @@
-''' <summary>Instruments on the administrator's page (job 10).</summary>
+''' <summary>Instruments on the administrator's page.</summary>
 Public Class InstrumentTests
     Implements IDisposable
 

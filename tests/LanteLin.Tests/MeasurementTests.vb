@@ -1,4 +1,4 @@
-''' <summary>Measurement (jobs 11 to 14), through the refractometer's stand-in on a pty.</summary>
+''' <summary>Measurement, through the refractometer's stand-in on a pty.</summary>
 Public Class MeasurementTests
     Implements IDisposable
 

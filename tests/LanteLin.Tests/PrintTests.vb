@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports System.Text.RegularExpressions
 
-''' <summary>The printed reports (jobs 15, 18 and 19), through the print dialog and the preview to the PDF printer.</summary>
+''' <summary>The printed reports, through the print dialog and the preview to the PDF printer.</summary>
 Public Class PrintTests
     Implements IDisposable
 

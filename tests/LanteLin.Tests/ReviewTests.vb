@@ -1,4 +1,4 @@
-''' <summary>Review and audit (jobs 14, 16, 17 and 19).</summary>
+''' <summary>Review and audit.</summary>
 Public Class ReviewTests
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-''' <summary>Start and leave (jobs 1 to 3).</summary>
+''' <summary>Start and leave.</summary>
 Public Class StartTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-''' <summary>Users and login (jobs 4 to 9).</summary>
+''' <summary>Users and login.</summary>
 Public Class UserTests
 
     <Theory>
