@@ -152,21 +152,21 @@ Partial Public Class Form1
             e.Graphics.DrawString("Refractive Index", printFont, _
             Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(Y), _
                 e.MarginBounds.Width, CInt(printFont.GetHeight(e.Graphics))), sf)
-            e.Graphics.DrawString(": " & Trim(CStr(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(5).Value)), printFont, _
+            e.Graphics.DrawString(": " & Trim(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(5).Value), printFont, _
             Brushes.Black, CSng(e.MarginBounds.Left + e.MarginBounds.Width / 2), Y, sf)
             Y = Y + Spacing
             ' Print Brix Value
             e.Graphics.DrawString("Brix Value", printFont, _
             Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(Y), _
                 e.MarginBounds.Width, CInt(printFont.GetHeight(e.Graphics))), sf)
-            e.Graphics.DrawString(": " & Trim(CStr(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(6).Value)), printFont, _
+            e.Graphics.DrawString(": " & Trim(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(6).Value), printFont, _
             Brushes.Black, CSng(e.MarginBounds.Left + e.MarginBounds.Width / 2), Y, sf)
             Y = Y + Spacing
             ' Print Factor Value
             e.Graphics.DrawString(CStr(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(8).Value), printFont, _
             Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(Y), _
                 e.MarginBounds.Width, CInt(printFont.GetHeight(e.Graphics))), sf)
-            e.Graphics.DrawString(": " & Trim(CStr(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(7).Value)), printFont, _
+            e.Graphics.DrawString(": " & Trim(DataGridView4.SelectedRows(PageIndexReview - 1).Cells(7).Value), printFont, _
             Brushes.Black, CSng(e.MarginBounds.Left + e.MarginBounds.Width / 2), Y, sf)
             Y = Y + Spacing
             ' Print Sample Temperature
