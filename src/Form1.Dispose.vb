@@ -6,12 +6,6 @@ Imports System.IO.Ports
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-    'Required by the Windows Form Designer
-
-#End Region
-
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         ' The port closes first, so it is released even if saving the layout throws.

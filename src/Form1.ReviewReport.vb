@@ -141,9 +141,7 @@ Partial Public Class Form1
             PageIndexReview = 1
             Me.PrintDocument2.PrinterSettings = Me.PrintDialog1.PrinterSettings
             PrintPreviewDialog1.Document = Me.PrintDocument2
-            If (Me.PrintPreviewDialog1.ShowDialog() = DialogResult.OK) Then
-                ReviewIndex = 0
-            End If
+            Me.PrintPreviewDialog1.ShowDialog()
             ' Mono's preview has no working print button and leaves the document on its preview controller, so the
             ' report goes to the chosen printer through a standard controller once the preview closes.
             ReviewIndex = 0
